@@ -18,7 +18,7 @@ Public Class frmApiary
     ''' </summary>
     Sub Reset()
         txtApiaryID.Text = ""
-        dtpDate.Text = Today()
+        dtpDate.Value = Today
         txtApiaryName.Text = ""
         txtDistrict.Text = ""
         txtPhone.Text = ""

@@ -20,7 +20,7 @@ Public Class frmApiaryRecord
             ' this mapping.
             frmApiary.txtApiaryID.Text = row.Cells(0).Value.ToString
             frmApiary.txtApiaryName.Text = row.Cells(1).Value.ToString
-            frmApiary.dtpDate.Text = row.Cells(2).Value.ToString
+            frmApiary.dtpDate.Value = row.Cells(2).Value
             frmApiary.txtOwner.Text = row.Cells(3).Value.ToString
             frmApiary.txtPhone.Text = row.Cells(4).Value.ToString
             frmApiary.txtLocation.Text = row.Cells(5).Value.ToString

@@ -21,7 +21,7 @@ Public Class frmGeneralInspectionRecord
             frmInsp_General.txtID.Text = dr.Cells(0).Value.ToString
             frmInsp_General.cmbHiveID.Text = dr.Cells(1).Value.ToString
             frmInsp_General.txtApiaryName.Text = dr.Cells(2).Value.ToString
-            frmInsp_General.dtpDate.Text = dr.Cells(3).Value.ToString
+            frmInsp_General.dtpDate.Value = dr.Cells(3).Value
             ' A box is checked only when the cell text is exactly "Yes". Any other text, including
             ' empty text from a null, leaves it unchecked.
             If dr.Cells(4).Value.ToString = "Yes" Then
@@ -116,11 +116,7 @@ Public Class frmGeneralInspectionRecord
         Dim rowcounter As Short
         Dim colcounter As Short
 
-        ' The created object is cast to Excel.Application, so this needs Excel registered as a COM
-        ' class on the machine.
-        Dim officeType As Type = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
-
-        Dim excelApp As Microsoft.Office.Interop.Excel.Application = CType(Activator.CreateInstance(officeType), Microsoft.Office.Interop.Excel.Application)
+        Dim excelApp As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.Application
         Try
             Dim book As Microsoft.Office.Interop.Excel.Workbook
             book = excelApp.Workbooks.Add()
@@ -188,8 +184,8 @@ Public Class frmGeneralInspectionRecord
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         txtApiary.Text = ""
-        dtpInspDateFrom.Text = Today
-        dtpInspDateTo.Text = Today
+        dtpInspDateFrom.Value = Today
+        dtpInspDateTo.Value = Today
         ' A reset reloads every record, ordered by apiary name and then date.
         GetData()
     End Sub

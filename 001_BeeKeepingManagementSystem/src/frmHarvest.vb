@@ -19,7 +19,7 @@ Public Class frmHarvest
     ''' </summary>
     Public Sub Reset()
         txtApiaryID.Text = ""
-        dtpDate.Text = Today
+        dtpDate.Value = Today
         cmbApiaryName.Text = ""
         txtMoisturePer.Text = ""
         txtNectarSource.Text = ""

@@ -28,7 +28,7 @@ Public Class frmHarvestRecord
             frmHarvest.txtID.Text = row.Cells(0).Value.ToString()
             frmHarvest.txtApiaryID.Text = row.Cells(1).Value.ToString()
             frmHarvest.cmbApiaryName.Text = row.Cells(2).Value.ToString()
-            frmHarvest.dtpDate.Text = row.Cells(3).Value.ToString()
+            frmHarvest.dtpDate.Value = row.Cells(3).Value
             frmHarvest.cmbProduct.Text = row.Cells(4).Value.ToString()
             frmHarvest.txtQty.Text = row.Cells(5).Value.ToString()
             frmHarvest.txtNectarSource.Text = row.Cells(6).Value.ToString()
@@ -190,8 +190,8 @@ Public Class frmHarvestRecord
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         txtApiary.Text = ""
-        dtpHarvestDateFrom.Text = Today
-        dtpHarvestDateTo.Text = Today
+        dtpHarvestDateFrom.Value = Today
+        dtpHarvestDateTo.Value = Today
         Call GetData()
     End Sub
 

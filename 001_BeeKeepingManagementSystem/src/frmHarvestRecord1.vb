@@ -144,8 +144,8 @@ Public Class frmHarvestRecord1
 
         ' Both pickers are reset to today, so a date search straight after a reset covers only
         ' today.
-        dtpHarvestDateFrom.Text = Today()
-        dtpHarvestDateTo.Text = Today()
+        dtpHarvestDateFrom.Value = Today
+        dtpHarvestDateTo.Value = Today
 
         GetData()
     End Sub

@@ -31,7 +31,7 @@ Public Class frmHiveConditionRecord
 
             frmInsp_HiveCondition.cmbHiveID.Text = dgvrow.Cells(1).Value.ToString
             frmInsp_HiveCondition.txtApiaryName.Text = dgvrow.Cells(2).Value.ToString
-            frmInsp_HiveCondition.dtpDate.Text = dgvrow.Cells(3).Value.ToString
+            frmInsp_HiveCondition.dtpDate.Value = dgvrow.Cells(3).Value
 
 
             frmInsp_HiveCondition.cmbPopulation.Text = dgvrow.Cells(4).Value.ToString
@@ -219,8 +219,8 @@ Public Class frmHiveConditionRecord
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         txtApiary.Text = ""
-        dtpInspDateFrom.Text = Today()
-        dtpInspDateTo.Text = Today()
+        dtpInspDateFrom.Value = Today
+        dtpInspDateTo.Value = Today
         GetData()
     End Sub
 

@@ -71,12 +71,9 @@ Public Class frmHiveConditionRecord1
         ' Int16 holds at most 32767, so a larger row count throws on the assignment below, and the
         ' Catch reports it.
         Dim x, y, totColumns, totRows As Int16
-        Dim exceltype As Type
         ' This runs before the Try, so if Excel cannot be created, the error reaches the caller
         ' instead of the message box, and the cursor is not reset.
-        Dim excelguid As New Guid("00024500-0000-0000-C000-000000000046")
-        exceltype = Type.GetTypeFromCLSID(excelguid)
-        obj = Activator.CreateInstance(exceltype)
+        obj = New Excel.Application
         Try
             book = obj.Workbooks.Add
             sheet = book.Worksheets(1)
@@ -145,8 +142,8 @@ Public Class frmHiveConditionRecord1
         ' Clearing the text raises TextChanged, which runs the apiary query with "%". GetData runs
         ' last, so its full, ordered list is what stays in the grid.
         txtApiary.Text = ""
-        dtpInspDateFrom.Text = Today
-        dtpInspDateTo.Text = Today
+        dtpInspDateFrom.Value = Today
+        dtpInspDateTo.Value = Today
         GetData()
 
     End Sub

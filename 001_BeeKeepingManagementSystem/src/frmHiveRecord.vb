@@ -19,7 +19,7 @@ Public Class frmHiveRecord
             ' Cells(n) follow the column order of the SELECT in GetData and
             ' txtApiarys_TextChanged, so reordering that query means changing these indexes.
             frmHive.txtHiveID.Text = drv.Cells(0).Value.ToString
-            frmHive.dtpDate.Text = drv.Cells(1).Value.ToString
+            frmHive.dtpDate.Value = drv.Cells(1).Value
             frmHive.cmbType.Text = drv.Cells(2).Value.ToString
             frmHive.txtApiaryID.Text = drv.Cells(3).Value.ToString
             frmHive.cmbApiaryName.Text = drv.Cells(4).Value.ToString
@@ -94,7 +94,6 @@ Public Class frmHiveRecord
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
 #Region "Export to Excel"
         Cursor.Current = Cursors.WaitCursor
-        Dim ExcelItem As Type
         Dim MyApp As Microsoft.Office.Interop.Excel.Application
         Dim MyBook As Microsoft.Office.Interop.Excel.Workbook
         Dim MySheet As Microsoft.Office.Interop.Excel.Worksheet
@@ -103,8 +102,7 @@ Public Class frmHiveRecord
         Dim m_intRowCount As Int16
         Dim m_intColumnCount As Int16
 
-        ExcelItem = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
-        MyApp = Activator.CreateInstance(ExcelItem)
+        MyApp = New Microsoft.Office.Interop.Excel.Application
 
         Try
             MyBook = MyApp.Workbooks.Add

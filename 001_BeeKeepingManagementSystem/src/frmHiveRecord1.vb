@@ -73,9 +73,8 @@ Public Class frmHiveRecord1
         Cursor.Current = Cursors.WaitCursor
 
         ' The Int16 counters limit the export to 32,767 rows and columns.
-        Dim TypeExcel As Type, xlBook As Microsoft.Office.Interop.Excel.Workbook, ObjSheet As Microsoft.Office.Interop.Excel.Worksheet, iRecordsCount As Int16, iColumnCount As Int16, i As Int16, j As Int16, objApp As Microsoft.Office.Interop.Excel.Application
-        TypeExcel = Type.GetTypeFromCLSID(New Guid("00024500-0000-0000-C000-000000000046"))
-        objApp = CType(Activator.CreateInstance(TypeExcel), Microsoft.Office.Interop.Excel.Application)
+        Dim xlBook As Microsoft.Office.Interop.Excel.Workbook, ObjSheet As Microsoft.Office.Interop.Excel.Worksheet, iRecordsCount As Int16, iColumnCount As Int16, i As Int16, j As Int16, objApp As Microsoft.Office.Interop.Excel.Application
+        objApp = New Microsoft.Office.Interop.Excel.Application
 
         Try
             xlBook = objApp.Workbooks.Add

@@ -21,7 +21,7 @@ Public Class frmInsp_General
     ''' </summary>
     Sub Reset()
         txtApiaryName.Text = ""
-        dtpDate.Text = Today
+        dtpDate.Value = Today
         cmbHiveID.Text = ""
         cmbTemp.Text = ""
         cmbState.Text = ""

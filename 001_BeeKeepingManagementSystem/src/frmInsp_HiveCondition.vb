@@ -18,7 +18,7 @@ Public Class frmInsp_HiveCondition
     ''' </summary>
     Public Sub Reset()
         txtApiaryName.Text = ""
-        dtpDate.Text = Today
+        dtpDate.Value = Today
         cmbHiveID.Text = ""
         cmbPopulation.Text = ""
         cmbEquipmentCondition.Text = ""

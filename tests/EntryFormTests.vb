@@ -1,0 +1,100 @@
+''' <summary>Part 001's entry forms save, update and delete real rows.</summary>
+Public Class EntryFormTests
+    Inherits UiTest
+
+    Private Sub AddApiary(ByVal id As String, ByVal name As String)
+        Db("insert into Apiary(ID, Apiary_Name, Apiary_Date) VALUES (?, ?, #01/Jan/2026#)", id, name)
+    End Sub
+
+    <Test>
+    Public Sub BeekeeperIsSavedUpdatedAndDeleted()
+        Dim f = MyProject.Forms.frmBeeKeeper
+        f.Show()
+        f.txtBeekeeperName.Text = "Reza"
+        f.cmbCountry.Text = "Iran"
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        Dim id As String = f.txtBeekeeperID.Text
+        StringAssert.IsMatch("^B-[1-9]{6}$", id)
+        Assert.That(f.cmbCountry.Items, Has.Member("Iran"))
+
+        f.btnGetData.PerformClick()
+        PickRow(Grid(MyProject.Forms.frmBeekeeperRecord), 0)
+        Assert.That({f.txtBeekeeperID.Text, f.cmbCountry.Text, f.btnUpdate_record.Enabled}, [Is].EqualTo({id, "Iran", True}))
+        f.txtBeekeeperName.Text = "Reza Karimi"
+        Click(f.btnUpdate_record)
+        Assert.That(Db("select Beekeeper_name from Beekeeper where ID=?", id).Rows(0)(0), [Is].EqualTo("Reza Karimi"))
+
+        Assert.That(Click(f.btnDelete, "Yes"), [Is].EqualTo({"Confirmation: Do you really want to delete this record?", "Record: Successfully deleted"}))
+        Assert.That(Db("select * from Beekeeper").Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub BeekeeperWithoutNameIsRefused()
+        Dim f = MyProject.Forms.frmBeeKeeper
+        f.Show()
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Input Error: Please enter Beekeeper name"}))
+        Assert.That(Db("select * from Beekeeper").Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub ApiaryIsSavedWithItsDateAndAnExistingIdIsRefused()
+        Dim f = MyProject.Forms.frmApiary
+        f.Show()
+        f.txtApiaryID.Text = "A1"
+        f.txtApiaryName.Text = "Hill"
+        f.dtpDate.Value = New Date(2026, 3, 5)
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        Assert.That(Db("select Apiary_Date from Apiary where ID='A1'").Rows(0)(0), [Is].EqualTo(New Date(2026, 3, 5)))
+
+        f.btnNewRecord.PerformClick()
+        f.txtApiaryID.Text = "A1"
+        f.txtApiaryName.Text = "Valley"
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Input Error: Apiary ID Already Exists"}))
+        Assert.That(Db("select * from Apiary").Rows.Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
+    Public Sub HarvestIsSavedForThePickedApiaryAndUpdated()
+        AddApiary("A1", "Hill")
+        Db("insert into Product(ProductName) VALUES ('Honey')")
+        Dim f = MyProject.Forms.frmHarvest
+        f.Show()
+        f.cmbApiaryName.SelectedItem = "Hill"
+        Assert.That(f.txtApiaryID.Text, [Is].EqualTo("A1"))
+        f.cmbProduct.SelectedItem = "Honey"
+        f.txtQty.Text = "250"
+        f.txtMoisturePer.Text = "18.5"
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        Dim row As DataRow = Db("select ID, ApiaryID, Quantity, MoisturePer from Harvest").Rows(0)
+        Assert.That({row(1), row(2), row(3)}, [Is].EqualTo({"A1", 250L, 18.5}))
+
+        f.btnGetData.PerformClick()
+        PickRow(Grid(MyProject.Forms.frmHarvestRecord), 0)
+        Assert.That({f.txtID.Text, f.cmbApiaryName.Text, f.txtQty.Text}, [Is].EqualTo({row(0).ToString(), "Hill", "250"}))
+        f.txtQty.Text = "300"
+        Click(f.btnUpdate_record)
+        Assert.That(Db("select Quantity from Harvest").Rows(0)(0), [Is].EqualTo(300L))
+    End Sub
+
+    <Test>
+    Public Sub BothInspectionsAreSavedForAHive()
+        AddApiary("A1", "Hill")
+        Db("insert into Hive(ID, ApiaryID) VALUES ('H1', 'A1')")
+        Dim g = MyProject.Forms.frmInsp_General
+        g.Show()
+        g.cmbHiveID.SelectedItem = "H1"
+        Assert.That(g.txtApiaryName.Text, [Is].EqualTo("Hill"))
+        g.txtStrengthPer.Text = "80"
+        g.chkQueen.Checked = True
+        Assert.That(Click(g.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        Assert.That(Db("select chkQueen, chkEggs, StrengthPer from Inspection_general where Hive_ID='H1'").Rows(0).ItemArray, [Is].EqualTo({"Yes", "No", 80.0}))
+
+        Dim c = MyProject.Forms.frmInsp_HiveCondition
+        c.Show()
+        c.cmbHiveID.SelectedItem = "H1"
+        c.dtpDate.Value = New Date(2026, 4, 2)
+        c.CheckBox2.Checked = True
+        Assert.That(Click(c.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        Assert.That(Db("select hive_cond_date, Brace_Comb, Propolis from Inspection_Hive_condition").Rows(0).ItemArray, [Is].EqualTo({New Date(2026, 4, 2), "No", "Yes"}))
+    End Sub
+End Class

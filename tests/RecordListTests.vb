@@ -1,0 +1,47 @@
+Imports System.IO
+
+''' <summary>Part 001's record lists: filters, date ranges and the export.</summary>
+Public Class RecordListTests
+    Inherits UiTest
+
+    <SetUp>
+    Public Sub TwoApiaries()
+        Db("insert into Apiary(ID, Apiary_Name, Apiary_Date) VALUES ('A1', 'Hill', #01/Jan/2026#)")
+        Db("insert into Apiary(ID, Apiary_Name, Apiary_Date) VALUES ('A2', 'Valley', #01/Feb/2026#)")
+    End Sub
+
+    <Test>
+    Public Sub NameFilterKeepsTheMatchingApiaries()
+        Dim f = MyProject.Forms.frmApiaryRecord
+        f.Show()
+        Assert.That(Column(Grid(f), "Apiary Name"), [Is].EqualTo({"Hill", "Valley"}))
+        f.Controls.Find("txtApiary", True)(0).Text = "Va"
+        Assert.That(Column(Grid(f), "Apiary Name"), [Is].EqualTo({"Valley"}))
+    End Sub
+
+    <Test>
+    Public Sub DateRangeFindsInspectionsSavedWithDateLiterals()
+        Db("insert into Hive(ID, ApiaryID) VALUES ('H1', 'A1')")
+        Db("insert into Inspection_Hive_condition(Hive_ID, hive_cond_date) VALUES ('H1', #10/Mar/2026#)")
+        Db("insert into Inspection_Hive_condition(Hive_ID, hive_cond_date) VALUES ('H1', #20/Mar/2026#)")
+        Dim f = MyProject.Forms.frmHiveConditionRecord
+        f.Show()
+        f.dtpInspDateFrom.Value = New Date(2026, 3, 15)
+        f.dtpInspDateTo.Value = New Date(2026, 3, 20)
+        f.Button2.PerformClick()
+        Assert.That(Column(Grid(f), "Inspection Date"), [Is].EqualTo({New Date(2026, 3, 20).ToString()}))
+    End Sub
+
+    <Test>
+    Public Sub ExportWritesTheGridToCsv()
+        Dim f = MyProject.Forms.frmApiaryRecord
+        f.Show()
+        Dim before As DateTime = DateTime.Now.AddSeconds(-1)
+        Click(f.Button3)
+        Dim csv As FileInfo = New DirectoryInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Excel")).GetFiles("*.csv").OrderBy(Function(x) x.LastWriteTime).Last()
+        Assert.That(csv.LastWriteTime, [Is].GreaterThan(before))
+        Dim lines As String() = File.ReadAllLines(csv.FullName)
+        Assert.That(lines(0), [Does].StartWith("ID,Apiary Name,Date,Owner"))
+        Assert.That(lines.Skip(1).Select(Function(l) l.Split(","c)(1)), [Is].EqualTo({"Hill", "Valley"}))
+    End Sub
+End Class
