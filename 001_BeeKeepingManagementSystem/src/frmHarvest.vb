@@ -20,7 +20,7 @@ Public Class frmHarvest
     Public Sub Reset()
         txtApiaryID.Text = ""
         dtpDate.Value = Today
-        cmbApiaryName.Text = ""
+        cmbApiaryName.SelectedIndex = -1
         txtMoisturePer.Text = ""
         txtNectarSource.Text = ""
         cmbProduct.Text = ""
