@@ -108,7 +108,7 @@ Public Class frmMain
     End Sub
 
     Private Sub BeekeepersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeekeepersToolStripMenuItem2.Click
-        frmBeekeeperRecord1.Show()
+        frmBeekeeperRecord.Show()
     End Sub
 
     Private Sub AviaryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AviaryToolStripMenuItem.Click
@@ -154,7 +154,7 @@ Public Class frmMain
     End Sub
 
     Private Sub GeneralToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GeneralToolStripMenuItem1.Click
-        frmGeneralInspectionRecord1.Show()
+        frmGeneralInspectionRecord.Show()
     End Sub
 
     Private Sub HarvestToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HarvestToolStripMenuItem1.Click
@@ -206,7 +206,7 @@ Public Class frmMain
         frmCustomerRecord2.Hide()
         frmBeeKeeper.Hide()
         frmBeekeeperRecord.Hide()
-        frmBeekeeperRecord1.Hide()
+        frmBeekeeperRecord.Hide()
         frmInsp_General.Hide()
         frmInsp_HiveCondition.Hide()
         frmSales.Hide()
@@ -214,7 +214,7 @@ Public Class frmMain
         frmSalesRecord1.Hide()
         frmStock.Hide()
         frmGeneralInspectionRecord.Hide()
-        frmGeneralInspectionRecord1.Hide()
+        frmGeneralInspectionRecord.Hide()
         frmRegistration.Hide()
 
         frmEquipmentPricing.Hide()

@@ -1,0 +1,3 @@
+Public Class frmCustomerRecord
+
+End Class

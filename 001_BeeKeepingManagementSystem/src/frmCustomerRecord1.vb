@@ -1,0 +1,3 @@
+Public Class frmCustomerRecord1
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmCustomerRecord2
+
+End Class

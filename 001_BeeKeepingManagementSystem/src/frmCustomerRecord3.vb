@@ -1,0 +1,3 @@
+Public Class frmCustomerRecord3
+
+End Class

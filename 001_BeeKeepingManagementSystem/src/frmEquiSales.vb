@@ -1,0 +1,3 @@
+Public Class frmEquiSales
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmEquipmentPricing
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmEquipmentsStock
+
+End Class

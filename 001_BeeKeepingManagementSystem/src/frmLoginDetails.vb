@@ -1,0 +1,3 @@
+Public Class frmLoginDetails
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmProductPricing
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmProductRecord
+
+End Class

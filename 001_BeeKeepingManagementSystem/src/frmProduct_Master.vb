@@ -1,0 +1,3 @@
+Public Class frmProduct_Master
+
+End Class

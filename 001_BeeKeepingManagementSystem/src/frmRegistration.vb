@@ -1,0 +1,3 @@
+Public Class frmRegistration
+
+End Class

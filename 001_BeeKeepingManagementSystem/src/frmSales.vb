@@ -1,0 +1,3 @@
+Public Class frmSales
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSalesRecord1
+
+End Class

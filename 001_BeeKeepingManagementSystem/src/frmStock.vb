@@ -1,0 +1,3 @@
+Public Class frmStock
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmSystemInfo
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmcustomer
+
+End Class

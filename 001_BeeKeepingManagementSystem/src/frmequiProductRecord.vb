@@ -1,0 +1,3 @@
+Public Class frmequiProductRecord
+
+End Class

@@ -1,0 +1,3 @@
+Public Class frmequiSalesRecord
+
+End Class

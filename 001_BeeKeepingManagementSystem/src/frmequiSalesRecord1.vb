@@ -1,0 +1,3 @@
+Public Class frmequiSalesRecord1
+
+End Class
