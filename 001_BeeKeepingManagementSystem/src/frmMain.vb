@@ -107,6 +107,10 @@ Public Class frmMain
         frmBeeKeeper.Show()
     End Sub
 
+    Private Sub CustomersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersToolStripMenuItem2.Click
+        frmCustomerRecord1.Show()
+    End Sub
+
     Private Sub BeekeepersToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BeekeepersToolStripMenuItem2.Click
         frmBeekeeperRecord.Show()
     End Sub

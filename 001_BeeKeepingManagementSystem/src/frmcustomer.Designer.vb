@@ -22,18 +22,253 @@ Partial Class frmcustomer
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Dim Label1 As System.Windows.Forms.Label
+        Dim Label2 As System.Windows.Forms.Label
+        Dim Label3 As System.Windows.Forms.Label
+        Dim Label4 As System.Windows.Forms.Label
+        Dim Label5 As System.Windows.Forms.Label
+        Dim Label6 As System.Windows.Forms.Label
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmcustomer))
+        Me.GroupBoxGuestInfo = New System.Windows.Forms.GroupBox()
+        Me.txtCustomerID = New System.Windows.Forms.TextBox()
+        Me.txtCustomerName = New System.Windows.Forms.TextBox()
+        Me.txtAddress = New System.Windows.Forms.TextBox()
+        Me.txtCity = New System.Windows.Forms.TextBox()
+        Me.txtContactNo = New System.Windows.Forms.TextBox()
+        Me.txtNotes = New System.Windows.Forms.TextBox()
+        Me.panel1 = New System.Windows.Forms.Panel()
+        Me.btnNewRecord = New System.Windows.Forms.Button()
+        Me.btnSave = New System.Windows.Forms.Button()
+        Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnUpdate_record = New System.Windows.Forms.Button()
+        Me.btnGetData = New System.Windows.Forms.Button()
+        Label1 = New System.Windows.Forms.Label()
+        Label2 = New System.Windows.Forms.Label()
+        Label3 = New System.Windows.Forms.Label()
+        Label4 = New System.Windows.Forms.Label()
+        Label5 = New System.Windows.Forms.Label()
+        Label6 = New System.Windows.Forms.Label()
+        Me.GroupBoxGuestInfo.SuspendLayout()
+        Me.panel1.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Label1.AutoSize = True
+        Label1.ForeColor = System.Drawing.Color.Black
+        Label1.Location = New System.Drawing.Point(43, 30)
+        Label1.Name = "Label1"
+        Label1.Size = New System.Drawing.Size(101, 14)
+        Label1.Text = "شماره مشتری"
+        '
+        'txtCustomerID
+        '
+        Me.txtCustomerID.Location = New System.Drawing.Point(188, 30)
+        Me.txtCustomerID.Name = "txtCustomerID"
+        Me.txtCustomerID.ReadOnly = True
+        Me.txtCustomerID.Size = New System.Drawing.Size(149, 22)
+        Me.txtCustomerID.TabIndex = 0
+        '
+        'Label2
+        '
+        Label2.AutoSize = True
+        Label2.ForeColor = System.Drawing.Color.Black
+        Label2.Location = New System.Drawing.Point(43, 61)
+        Label2.Name = "Label2"
+        Label2.Size = New System.Drawing.Size(101, 14)
+        Label2.Text = "نام مشتری"
+        '
+        'txtCustomerName
+        '
+        Me.txtCustomerName.Location = New System.Drawing.Point(188, 61)
+        Me.txtCustomerName.Name = "txtCustomerName"
+        Me.txtCustomerName.Size = New System.Drawing.Size(292, 22)
+        Me.txtCustomerName.TabIndex = 1
+        '
+        'Label3
+        '
+        Label3.AutoSize = True
+        Label3.ForeColor = System.Drawing.Color.Black
+        Label3.Location = New System.Drawing.Point(43, 92)
+        Label3.Name = "Label3"
+        Label3.Size = New System.Drawing.Size(101, 14)
+        Label3.Text = "آدرس"
+        '
+        'txtAddress
+        '
+        Me.txtAddress.Location = New System.Drawing.Point(188, 92)
+        Me.txtAddress.Name = "txtAddress"
+        Me.txtAddress.Size = New System.Drawing.Size(292, 22)
+        Me.txtAddress.TabIndex = 2
+        '
+        'Label4
+        '
+        Label4.AutoSize = True
+        Label4.ForeColor = System.Drawing.Color.Black
+        Label4.Location = New System.Drawing.Point(43, 123)
+        Label4.Name = "Label4"
+        Label4.Size = New System.Drawing.Size(101, 14)
+        Label4.Text = "شهر"
+        '
+        'txtCity
+        '
+        Me.txtCity.Location = New System.Drawing.Point(188, 123)
+        Me.txtCity.Name = "txtCity"
+        Me.txtCity.Size = New System.Drawing.Size(292, 22)
+        Me.txtCity.TabIndex = 3
+        '
+        'Label5
+        '
+        Label5.AutoSize = True
+        Label5.ForeColor = System.Drawing.Color.Black
+        Label5.Location = New System.Drawing.Point(43, 154)
+        Label5.Name = "Label5"
+        Label5.Size = New System.Drawing.Size(101, 14)
+        Label5.Text = "شماره تماس"
+        '
+        'txtContactNo
+        '
+        Me.txtContactNo.Location = New System.Drawing.Point(188, 154)
+        Me.txtContactNo.Name = "txtContactNo"
+        Me.txtContactNo.Size = New System.Drawing.Size(292, 22)
+        Me.txtContactNo.TabIndex = 4
+        '
+        'Label6
+        '
+        Label6.AutoSize = True
+        Label6.ForeColor = System.Drawing.Color.Black
+        Label6.Location = New System.Drawing.Point(43, 185)
+        Label6.Name = "Label6"
+        Label6.Size = New System.Drawing.Size(101, 14)
+        Label6.Text = "توضیحات"
+        '
+        'txtNotes
+        '
+        Me.txtNotes.Multiline = True
+        Me.txtNotes.Location = New System.Drawing.Point(188, 185)
+        Me.txtNotes.Name = "txtNotes"
+        Me.txtNotes.Size = New System.Drawing.Size(292, 60)
+        Me.txtNotes.TabIndex = 5
+        '
+        'GroupBoxGuestInfo
+        '
+        Me.GroupBoxGuestInfo.BackColor = System.Drawing.Color.Transparent
+        Me.GroupBoxGuestInfo.Controls.Add(Me.txtCustomerID)
+        Me.GroupBoxGuestInfo.Controls.Add(Label1)
+        Me.GroupBoxGuestInfo.Controls.Add(Me.txtCustomerName)
+        Me.GroupBoxGuestInfo.Controls.Add(Label2)
+        Me.GroupBoxGuestInfo.Controls.Add(Me.txtAddress)
+        Me.GroupBoxGuestInfo.Controls.Add(Label3)
+        Me.GroupBoxGuestInfo.Controls.Add(Me.txtCity)
+        Me.GroupBoxGuestInfo.Controls.Add(Label4)
+        Me.GroupBoxGuestInfo.Controls.Add(Me.txtContactNo)
+        Me.GroupBoxGuestInfo.Controls.Add(Label5)
+        Me.GroupBoxGuestInfo.Controls.Add(Me.txtNotes)
+        Me.GroupBoxGuestInfo.Controls.Add(Label6)
+        Me.GroupBoxGuestInfo.Location = New System.Drawing.Point(12, 12)
+        Me.GroupBoxGuestInfo.Name = "GroupBoxGuestInfo"
+        Me.GroupBoxGuestInfo.Size = New System.Drawing.Size(530, 260)
+        Me.GroupBoxGuestInfo.TabIndex = 0
+        Me.GroupBoxGuestInfo.TabStop = False
+        Me.GroupBoxGuestInfo.Text = "اطلاعات مشتری"
+        '
+        'panel1
+        '
+        Me.panel1.BackColor = System.Drawing.Color.Transparent
+        Me.panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.panel1.Controls.Add(Me.btnGetData)
+        Me.panel1.Controls.Add(Me.btnUpdate_record)
+        Me.panel1.Controls.Add(Me.btnSave)
+        Me.panel1.Controls.Add(Me.btnNewRecord)
+        Me.panel1.Controls.Add(Me.btnDelete)
+        Me.panel1.Location = New System.Drawing.Point(560, 18)
+        Me.panel1.Name = "panel1"
+        Me.panel1.Size = New System.Drawing.Size(111, 169)
+        Me.panel1.TabIndex = 1
+        '
+        'btnNewRecord
+        '
+        Me.btnNewRecord.Location = New System.Drawing.Point(9, 11)
+        Me.btnNewRecord.Name = "btnNewRecord"
+        Me.btnNewRecord.Size = New System.Drawing.Size(87, 26)
+        Me.btnNewRecord.TabIndex = 0
+        Me.btnNewRecord.Text = "جدید"
+        Me.btnNewRecord.UseVisualStyleBackColor = True
+        '
+        'btnSave
+        '
+        Me.btnSave.Location = New System.Drawing.Point(9, 42)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(87, 26)
+        Me.btnSave.TabIndex = 1
+        Me.btnSave.Text = "ذخیره"
+        Me.btnSave.UseVisualStyleBackColor = True
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Enabled = False
+        Me.btnDelete.Location = New System.Drawing.Point(9, 73)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(87, 26)
+        Me.btnDelete.TabIndex = 2
+        Me.btnDelete.Text = "حذف"
+        Me.btnDelete.UseVisualStyleBackColor = True
+        '
+        'btnUpdate_record
+        '
+        Me.btnUpdate_record.Enabled = False
+        Me.btnUpdate_record.Location = New System.Drawing.Point(9, 104)
+        Me.btnUpdate_record.Name = "btnUpdate_record"
+        Me.btnUpdate_record.Size = New System.Drawing.Size(87, 26)
+        Me.btnUpdate_record.TabIndex = 3
+        Me.btnUpdate_record.Text = "ویرایش"
+        Me.btnUpdate_record.UseVisualStyleBackColor = True
+        '
+        'btnGetData
+        '
+        Me.btnGetData.Location = New System.Drawing.Point(9, 135)
+        Me.btnGetData.Name = "btnGetData"
+        Me.btnGetData.Size = New System.Drawing.Size(87, 26)
+        Me.btnGetData.TabIndex = 4
+        Me.btnGetData.Text = "نمایش"
+        Me.btnGetData.UseVisualStyleBackColor = True
         '
         'frmcustomer
         '
+        Me.AcceptButton = Me.btnSave
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(687, 381)
+        Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
+        Me.BackgroundImage = My.Resources.Resources._3
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(687, 290)
+        Me.Controls.Add(Me.panel1)
+        Me.Controls.Add(Me.GroupBoxGuestInfo)
         Me.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
         Me.Name = "frmcustomer"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "مشتریان"
+        Me.GroupBoxGuestInfo.ResumeLayout(False)
+        Me.GroupBoxGuestInfo.PerformLayout()
+        Me.panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
+        Me.PerformLayout()
 
     End Sub
+    Friend WithEvents GroupBoxGuestInfo As System.Windows.Forms.GroupBox
+    Public WithEvents panel1 As System.Windows.Forms.Panel
+    Public WithEvents btnNewRecord As System.Windows.Forms.Button
+    Public WithEvents btnSave As System.Windows.Forms.Button
+    Public WithEvents btnDelete As System.Windows.Forms.Button
+    Public WithEvents btnUpdate_record As System.Windows.Forms.Button
+    Public WithEvents btnGetData As System.Windows.Forms.Button
+    Friend WithEvents txtCustomerID As System.Windows.Forms.TextBox
+    Friend WithEvents txtCustomerName As System.Windows.Forms.TextBox
+    Friend WithEvents txtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtCity As System.Windows.Forms.TextBox
+    Friend WithEvents txtContactNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtNotes As System.Windows.Forms.TextBox
 End Class
