@@ -1,3 +1,15 @@
+''' <summary>
+''' Names the program (the main window's title) with its version and description.
+''' </summary>
 Public Class frmAbout
 
+    Private Sub frmAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        lblName.Text = frmMain.Text
+        lblVersion.Text = "Version " & My.Application.Info.Version.ToString
+        lblDescription.Text = My.Application.Info.Description
+    End Sub
+
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
+        Me.Close()
+    End Sub
 End Class
