@@ -45,8 +45,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         Friend Sub New(ByVal csvPath As String)
             _sheets.Add(New Worksheet(csvPath))
-            _sheets.Add(New Worksheet(Nothing))
-            _sheets.Add(New Worksheet(Nothing))
         End Sub
 
         Default Public ReadOnly Property Item(ByVal index As Object) As Worksheet
@@ -78,7 +76,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         ''' <summary>Writes the used cells, from A1, as comma-separated lines.</summary>
         Friend Sub Save()
-            If _csvPath Is Nothing Then Return
             Dim lastRow As Integer = 0, lastCol As Integer = 0
             For Each cell As Point In Values.Keys
                 lastRow = Math.Max(lastRow, cell.Y)
@@ -120,21 +117,16 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Property Value As Object
-            Get
-                Dim v As Object = Nothing
-                _sheet.Values.TryGetValue(New Point(_col, _row), v)
-                Return v
-            End Get
+        Public WriteOnly Property Value As Object
             Set(ByVal v As Object)
                 _sheet.Values(New Point(_col, _row)) = v
                 _sheet.Save()
             End Set
         End Property
 
-        ''' <summary>Clears the cells of the range.</summary>
+        ''' <summary>Clears the sheet's cells (the forms delete only the whole sheet's).</summary>
         Public Function Delete() As Object
-            If _row = 0 Then _sheet.Values.Clear() Else _sheet.Values.Remove(New Point(_col, _row))
+            _sheet.Values.Clear()
             _sheet.Save()
             Return True
         End Function

@@ -11,7 +11,7 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Public Property ConnectionString As String
+        Private ReadOnly ConnectionString As String
         Private _state As ConnectionState = ConnectionState.Closed
 
         Public Sub New()
@@ -68,29 +68,22 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
+    ''' <summary>Binds by position: its name and type are not needed.</summary>
     Public Class OleDbParameter
-        Public Property ParameterName As String
-        Public Property OleDbType As OleDbType
         Public Property Value As Object
-
-        Public Sub New(ByVal name As String, ByVal value As Object)
-            ParameterName = name
-            Me.Value = value
-        End Sub
     End Class
 
     Public Class OleDbParameterCollection
         Inherits Collections.ObjectModel.Collection(Of OleDbParameter)
 
         Public Function AddWithValue(ByVal parameterName As String, ByVal value As Object) As OleDbParameter
-            Dim p As New OleDbParameter(parameterName, value)
+            Dim p As New OleDbParameter With {.Value = value}
             Add(p)
             Return p
         End Function
 
         Public Overloads Function Add(ByVal parameterName As String, ByVal type As OleDbType) As OleDbParameter
-            Dim p As New OleDbParameter(parameterName, Nothing)
-            p.OleDbType = type
+            Dim p As New OleDbParameter
             Add(p)
             Return p
         End Function
