@@ -97,4 +97,20 @@ Public Class EntryFormTests
         Assert.That(Click(c.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
         Assert.That(Db("select hive_cond_date, Brace_Comb, Propolis from Inspection_Hive_condition").Rows(0).ItemArray, [Is].EqualTo({New Date(2026, 4, 2), "No", "Yes"}))
     End Sub
+
+    <Test>
+    Public Sub SameHiveAndStatePickedAgainAfterNewAreSaved()
+        AddApiary("A1", "Hill")
+        Db("insert into Hive(ID, ApiaryID) VALUES ('H1', 'A1')")
+        Dim g = MyProject.Forms.frmInsp_General
+        g.Show()
+        For Each strength As String In {"80", "60"}
+            g.btnNewRecord.PerformClick()
+            g.cmbHiveID.SelectedItem = "H1"
+            g.cmbState.SelectedItem = "Active"
+            g.txtStrengthPer.Text = strength
+            Assert.That(Click(g.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        Next
+        Assert.That(Db("select Hive_ID || ' ' || Hive_State from Inspection_general where StrengthPer = 60").Rows(0)(0), [Is].EqualTo("H1 Active"))
+    End Sub
 End Class

@@ -60,6 +60,17 @@ Public Class SalesTests
     End Sub
 
     <Test>
+    Public Sub LineWithoutAPricedUnitIsRefused()
+        Dim f = NewBill()
+        AddLine("500", "2")
+        NewBill()
+        f.cmbProductName.SelectedItem = "Honey"
+        f.txtQty.Text = "2"
+        Assert.That(Click(f.btnAdd), [Is].EqualTo({"Input Error: Please select unit"}))
+        Assert.That({f.cmbUnit.Text, f.DataGridView1.Rows.Count.ToString}, [Is].EqualTo({"", "0"}))
+    End Sub
+
+    <Test>
     Public Sub BillWithoutCustomerOrLineIsRefused()
         Dim f = MyProject.Forms.frmSales
         f.Show()

@@ -45,15 +45,15 @@ Partial Class frmAbout
         '
         'lblDescription
         '
-        Me.lblDescription.AutoSize = True
         Me.lblDescription.Location = New System.Drawing.Point(20, 80)
+        Me.lblDescription.Size = New System.Drawing.Size(414, 34)
         Me.lblDescription.Name = "lblDescription"
         Me.lblDescription.TabIndex = 3
         '
         'btnOK
         '
         Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.btnOK.Location = New System.Drawing.Point(343, 120)
+        Me.btnOK.Location = New System.Drawing.Point(343, 130)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(87, 26)
         Me.btnOK.TabIndex = 0
@@ -66,7 +66,7 @@ Partial Class frmAbout
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.btnOK
-        Me.ClientSize = New System.Drawing.Size(454, 160)
+        Me.ClientSize = New System.Drawing.Size(454, 170)
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.lblName)
         Me.Controls.Add(Me.lblVersion)

@@ -27,6 +27,7 @@ Public Class frmApiary
         txtRegion.Text = ""
         txtLatitude.Text = ""
         cmbCountry.Text = ""
+        cmbCountry.SelectedIndex = -1
         txtLongitude.Text = ""
         txtPhone.Text = ""
 

@@ -49,8 +49,11 @@ Public Class frmBeeKeeper
         txtRegion.Text = ""
         txtPortion.Text = ""
         cmbCountry.Text = ""
+        cmbCountry.SelectedIndex = -1
         cmbGender.Text = ""
+        cmbGender.SelectedIndex = -1
         cmbPosition.Text = ""
+        cmbPosition.SelectedIndex = -1
 
         ' After a reset only Save is enabled. Delete and Update stay off until a record is
         ' present.

@@ -20,10 +20,12 @@ Public Class frmHarvest
     Public Sub Reset()
         txtApiaryID.Text = ""
         dtpDate.Value = Today
+        cmbApiaryName.Text = ""
         cmbApiaryName.SelectedIndex = -1
         txtMoisturePer.Text = ""
         txtNectarSource.Text = ""
         cmbProduct.Text = ""
+        cmbProduct.SelectedIndex = -1
         txtQty.Text = ""
         txtComment.Text = ""
         btnSave.Enabled = True

@@ -15,10 +15,14 @@ Public Class frmHive
         txtHiveID.Text = ""
         dtpDate.Value = Today
         cmbType.Text = ""
+        cmbType.SelectedIndex = -1
         txtApiaryID.Text = ""
+        cmbApiaryName.Text = ""
         cmbApiaryName.SelectedIndex = -1
         cmbState.Text = ""
+        cmbState.SelectedIndex = -1
         cmbQueen.Text = ""
+        cmbQueen.SelectedIndex = -1
         txtFrameCount.Text = ""
         txtStrength.Text = ""
         txtGPS.Text = ""

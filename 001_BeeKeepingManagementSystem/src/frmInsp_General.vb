@@ -23,8 +23,11 @@ Public Class frmInsp_General
         txtApiaryName.Text = ""
         dtpDate.Value = Today
         cmbHiveID.Text = ""
+        cmbHiveID.SelectedIndex = -1
         cmbTemp.Text = ""
+        cmbTemp.SelectedIndex = -1
         cmbState.Text = ""
+        cmbState.SelectedIndex = -1
         chkEggs.Checked = False
         chkQueen.Checked = False
         chkUncappedBlood.Checked = False

@@ -20,11 +20,17 @@ Public Class frmInsp_HiveCondition
         txtApiaryName.Text = ""
         dtpDate.Value = Today
         cmbHiveID.Text = ""
+        cmbHiveID.SelectedIndex = -1
         cmbPopulation.Text = ""
+        cmbPopulation.SelectedIndex = -1
         cmbEquipmentCondition.Text = ""
+        cmbEquipmentCondition.SelectedIndex = -1
         cmbFoundationType.Text = ""
+        cmbFoundationType.SelectedIndex = -1
         cmbQueenCells.Text = ""
+        cmbQueenCells.SelectedIndex = -1
         cmbLayingPattern.Text = ""
+        cmbLayingPattern.SelectedIndex = -1
         CheckBox1.Checked = False
         CheckBox2.Checked = False
 

@@ -189,6 +189,7 @@ Public Class frmMain
 
         frmLoginDetails.Hide()
         frmAbout.Hide()
+        frmSystemInfo.Hide()
         
         frmProductPricing.Hide()
         frmProductRecord.Hide()

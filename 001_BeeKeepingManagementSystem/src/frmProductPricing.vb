@@ -13,6 +13,7 @@ Public Class frmProductPricing
     Public Sub Reset()
         txtID.Text = ""
         cmbProductName.Text = ""
+        cmbProductName.SelectedIndex = -1
         txtVolume.Text = ""
         txtPrice.Text = ""
         btnSave.Enabled = True

@@ -18,6 +18,7 @@ Public Class frmSales
         txtCustomerName.Text = ""
         cmbProductName.SelectedIndex = -1
         cmbUnit.Items.Clear()
+        cmbUnit.Text = ""
         txtRate.Text = ""
         txtQty.Text = ""
         txtAmount.Text = ""
@@ -68,6 +69,7 @@ Public Class frmSales
             adp = New OleDbDataAdapter(cmd)
             adp.Fill(ds)
             cmbUnit.Items.Clear()
+            cmbUnit.Text = ""
             txtRate.Text = ""
             For Each dr As DataRow In ds.Tables(0).Rows
                 cmbUnit.Items.Add(dr(0).ToString)
@@ -121,6 +123,11 @@ Public Class frmSales
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
+            If Len(Trim(txtRate.Text)) = 0 Then
+                MessageBox.Show("Please select unit", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                cmbUnit.Focus()
+                Exit Sub
+            End If
             If Len(Trim(txtQty.Text)) = 0 Then
                 MessageBox.Show("Please enter quantity", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 txtQty.Focus()
