@@ -51,6 +51,7 @@ Public Class EntryFormTests
         f.txtApiaryName.Text = "Valley"
         Assert.That(Click(f.btnSave), [Is].EqualTo({"Input Error: Apiary ID Already Exists"}))
         Assert.That(Db("select * from Apiary").Rows.Count, [Is].EqualTo(1))
+        Assert.That(ConnectionOf(f), [Is].EqualTo(ConnectionState.Closed))
     End Sub
 
     <Test>
@@ -74,6 +75,31 @@ Public Class EntryFormTests
         f.txtQty.Text = "300"
         Click(f.btnUpdate_record)
         Assert.That(Db("select Quantity from Harvest").Rows(0)(0), [Is].EqualTo(300L))
+    End Sub
+
+    <Test>
+    Public Sub HarvestOfATypedApiaryNameIsRefused()
+        AddApiary("A1", "Hill")
+        Db("insert into Product(ProductName) VALUES ('Honey')")
+        Dim f = MyProject.Forms.frmHarvest
+        f.Show()
+        f.cmbProduct.SelectedItem = "Honey"
+        f.txtQty.Text = "250"
+        f.txtMoisturePer.Text = "18"
+        f.cmbApiaryName.Text = "Hillside"
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Input Error: Please select apiary"}))
+        f.cmbApiaryName.SelectedItem = "Hill"
+        f.cmbApiaryName.Text = "Hillside"
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Input Error: Please select apiary"}))
+        Assert.That(Db("select * from Harvest").Rows.Count, [Is].EqualTo(0))
+    End Sub
+
+    <Test>
+    Public Sub StrengthTakesOnePointAndTwoDecimals()
+        Dim g = MyProject.Forms.frmInsp_General
+        g.Show()
+        Dim box As TextBox = g.txtStrengthPer
+        Assert.That({Takes(box, "45", "6"c), Takes(box, "45.1", "2"c), Takes(box, "45.12", "3"c), Takes(box, "45.", "."c)}, [Is].EqualTo({True, True, False, False}))
     End Sub
 
     <Test>

@@ -35,6 +35,7 @@ Public Class StartTests
         m.BeekeepersToolStripMenuItem.PerformClick()
         m.BeekeepersToolStripMenuItem2.PerformClick()
         m.RegistrationToolStripMenuItem.PerformClick()
+        m.SystemInfoToolStripMenuItem.PerformClick()
         Assert.That({MyProject.Forms.frmBeeKeeper.Visible, MyProject.Forms.frmBeekeeperRecord.Visible, MyProject.Forms.frmRegistration.Visible}, [Is].All.True)
 
         m.LogoutToolStripMenuItem.PerformClick()
@@ -74,6 +75,15 @@ Public Class StartTests
         InFileDialog(backup, AddressOf MyProject.Forms.frmMain.RestoreToolStripMenuItem.PerformClick)
         Assert.That(Db("select ProductName from Product").Rows(0)(0), [Is].EqualTo("Honey"))
         File.Delete(live)
+    End Sub
+
+    <Test>
+    Public Sub BackupWithoutTheDatabaseIsReported()
+        File.Delete(Path.Combine(System.Windows.Forms.Application.StartupPath, "BKS_DB.accdb"))
+        LogIn("admin", "admin")
+        Dim seen = Answering(Sub() InFileDialog(Path.Combine(DataDir, "copy.accdb"), AddressOf MyProject.Forms.frmMain.BackupToolStripMenuItem.PerformClick))
+        Assert.That(seen, Has.Count.EqualTo(1).And.All.StartsWith("Error: "))
+        Assert.That(MyProject.Forms.frmMain.Visible)
     End Sub
 
     <Test>

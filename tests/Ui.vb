@@ -77,6 +77,25 @@ Public MustInherit Class UiTest
         Return Answering(Sub() raise.Invoke(grid, {e}), answers)
     End Function
 
+    ''' <summary>The state of the connection that the form keeps in its field con.</summary>
+    Protected Function ConnectionOf(ByVal form As Form) As ConnectionState
+        Return form.GetType().GetField("con", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form).State
+    End Function
+
+    ''' <summary>Puts a file that is no database where the database goes, so every query fails.</summary>
+    Protected Sub UnreadableDatabase()
+        File.WriteAllText(Path.Combine(DataDir, "BKS_DB.accdb"), "not a database")
+    End Sub
+
+    ''' <summary>A key typed at the end of the box's text; True when the box takes it.</summary>
+    Protected Function Takes(ByVal box As TextBox, ByVal text As String, ByVal key As Char) As Boolean
+        box.Text = text
+        box.SelectionStart = text.Length
+        Dim e As New KeyPressEventArgs(key)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+        Return Not e.Handled
+    End Function
+
     ''' <summary>A form's grid.</summary>
     Protected Function Grid(ByVal form As Form, Optional ByVal name As String = "dataGridView1") As DataGridView
         Return CType(form.Controls.Find(name, True)(0), DataGridView)

@@ -102,6 +102,8 @@ Public Class frmApiary
                 '***********************************************
                 '          To Check Apiary Name Validation
                 '***********************************************
+                rdr.Close()
+                con.Close()
                 con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
                 con.Open()
                 Dim mystring1 As String = "select Apiary_Name from Apiary where Apiary_Name=?"
@@ -116,6 +118,8 @@ Public Class frmApiary
                     If Not rdr Is Nothing Then rdr.Close()
                     Exit Sub
                 End If
+                rdr.Close()
+                con.Close()
                 con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
                 con.Open()
                 ' The date is not a parameter; it is written into the SQL between # delimiters as
@@ -143,10 +147,12 @@ Public Class frmApiary
                 btnSave.Enabled = False
                 ' Refreshed so that a newly typed country shows up among the suggestions.
                 FillCombo()
-                con.Close()
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Also reached by Exit Sub when the ID or the name is taken.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click

@@ -70,9 +70,10 @@ Public Class frmApiaryRecord
             Dim ds As New DataSet()
             da.Fill(ds, "Apiary")
             dataGridView1.DataSource = ds.Tables("Apiary").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Sub GetData()

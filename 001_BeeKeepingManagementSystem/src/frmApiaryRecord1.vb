@@ -36,9 +36,10 @@ Public Class frmApiaryRecord1
             Dim ds As DataSet = New DataSet
             adp.Fill(ds, "Apiary")
             dataGridView1.DataSource = ds.Tables("Apiary").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Sub GetData()

@@ -66,8 +66,8 @@ Public Class frmBeeKeeper
     End Sub
     ''__________________________________________________________Auto complete (position)
     Public Sub FillCombo()
+        Dim con As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            Dim con As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             adp = New OleDbDataAdapter
             adp.SelectCommand = New OleDb.OleDbCommand("SELECT distinct ([Position]) FROM Beekeeper", con)
@@ -86,13 +86,15 @@ Public Class frmBeeKeeper
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
 
     End Sub
     ''__________________________________________________________Auto complete (country)
     Public Sub FillCombo1()
+        Dim con As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            Dim con As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             adp = New OleDbDataAdapter
             adp.SelectCommand = New OleDb.OleDbCommand("SELECT distinct (Country) FROM Beekeeper", con)
@@ -110,6 +112,8 @@ Public Class frmBeeKeeper
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -278,9 +282,8 @@ Public Class frmBeeKeeper
     End Sub
     ''AuttoComplete NameOfGroup
     Sub Autocomplete()
-
+        Dim con As OleDbConnection = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             Dim cmd As OleDbCommand = New OleDbCommand("SELECT distinct NameOfGroup FROM Beekeeper", con)
             Dim ds As DataSet = New DataSet
@@ -297,10 +300,10 @@ Public Class frmBeeKeeper
             txtNameOfGrp.AutoCompleteSource = AutoCompleteSource.CustomSource
             txtNameOfGrp.AutoCompleteCustomSource = collection
             txtNameOfGrp.AutoCompleteMode = AutoCompleteMode.Suggest
-
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
 
     End Sub

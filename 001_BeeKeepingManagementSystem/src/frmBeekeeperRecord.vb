@@ -72,10 +72,11 @@ Public Class frmBeekeeperRecord
 
             adp.Fill(ds, "Beekeeper")
             dataGridView1.DataSource = ds.Tables("Beekeeper").DefaultView
-            con.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -89,9 +89,10 @@ Public Class frmGeneralInspectionRecord
             Dim ds As New DataSet
             adp.Fill(ds, "Inspection_General")
             dataGridView1.DataSource = ds.Tables("Inspection_General").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
 
     End Sub

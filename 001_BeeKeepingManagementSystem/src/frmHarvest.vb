@@ -101,8 +101,9 @@ Public Class frmHarvest
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             ' Checks run in form order and stop at the first empty field, moving focus there.
-            ' Nectar source and comment may be left blank.
-            If Len(Trim(cmbApiaryName.Text)) = 0 Then
+            ' The apiary must be one of the list with its ID found. Nectar source and comment may
+            ' be left blank.
+            If Len(Trim(cmbApiaryName.Text)) = 0 OrElse Len(Trim(txtApiaryID.Text)) = 0 OrElse Not cmbApiaryName.Items.Contains(cmbApiaryName.Text) Then
                 MessageBox.Show("Please select apiary", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 cmbApiaryName.Focus()
                 Return
@@ -196,7 +197,7 @@ Public Class frmHarvest
     Private Sub btnUpdate_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate_record.Click
         Try
             ' Same checks and order as Save.
-            If Len(Trim(cmbApiaryName.Text)) = 0 Then
+            If Len(Trim(cmbApiaryName.Text)) = 0 OrElse Len(Trim(txtApiaryID.Text)) = 0 OrElse Not cmbApiaryName.Items.Contains(cmbApiaryName.Text) Then
                 MessageBox.Show("Please select apiary", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 cmbApiaryName.Focus()
                 Return
@@ -261,6 +262,7 @@ Public Class frmHarvest
 
     Private Sub cmbApiaryName_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbApiaryName.SelectedIndexChanged
         Try
+            txtApiaryID.Text = ""
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
 
@@ -270,8 +272,8 @@ Public Class frmHarvest
 
             rdr = cmd.ExecuteReader()
             If rdr.Read Then
-                ' If no Apiary row has this name, txtApiaryID keeps its previous value. If several
-                ' rows share the name, the first one returned is used.
+                ' If no Apiary row has this name, txtApiaryID stays empty. If several rows share
+                ' the name, the first one returned is used.
                 txtApiaryID.Text = rdr.GetString(0)
             End If
             If Not rdr Is Nothing Then

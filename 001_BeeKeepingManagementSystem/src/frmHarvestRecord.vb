@@ -78,10 +78,11 @@ Public Class frmHarvestRecord
             ' Each search builds a new DataSet and replaces the grid's source, so earlier results
             ' are discarded.
             dataGridView1.DataSource = ds.Tables("Harvest").DefaultView
-            con.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

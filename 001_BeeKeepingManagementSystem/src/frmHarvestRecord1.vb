@@ -38,10 +38,11 @@ Public Class frmHarvestRecord1
             Dim ds As New DataSet
             da.Fill(ds, "Harvest")
             dataGridView1.DataSource = ds.Tables("Harvest").DefaultView
-            con.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     ''' <summary>

@@ -115,9 +115,10 @@ Public Class frmHiveConditionRecord
             Dim ds As New DataSet()
             adp.Fill(ds, "Inspection_Hive_Condition")
             Me.dataGridView1.DataSource = ds.Tables("Inspection_Hive_Condition").DefaultView
-            con.Close()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -41,9 +41,10 @@ Public Class frmHiveConditionRecord1
             adp.Fill(ds, "Inspection_Hive_Condition")
             ' Each query binds a new DataView, replacing whatever filter was shown before.
             dataGridView1.DataSource = ds.Tables("Inspection_Hive_Condition").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
 
     End Sub

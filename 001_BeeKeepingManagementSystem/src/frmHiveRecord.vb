@@ -70,9 +70,10 @@ Public Class frmHiveRecord
             adp.Fill(ds, "Hive")
             ' Each keystroke reruns the query and replaces the whole grid source.
             dataGridView1.DataSource = ds.Tables("Hive").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

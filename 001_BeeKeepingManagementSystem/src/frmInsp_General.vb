@@ -247,7 +247,8 @@ Public Class frmInsp_General
     End Sub
 
     ''' <summary>
-    ''' Lets through only control keys such as Backspace, digits and '.'.
+    ''' Lets through only control keys such as Backspace, digits and '.', with one '.' at most and
+    ''' two digits after it.
     ''' </summary>
     Private Sub txtStrengthPer_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtStrengthPer.KeyPress
         Dim c As Char = e.KeyChar
@@ -261,8 +262,8 @@ Public Class frmInsp_General
             s = s.Substring(0, i) & c & s.Substring(i + j)
             If Integer.TryParse(s, New Integer) AndAlso s.Length > 16 Then
                 e.Handled = True
-            ElseIf Double.TryParse(s, New Double) AndAlso s.IndexOf("."c) < s.Length - 3 Then
-                e.Handled = False
+            ElseIf s.IndexOf("."c) <> s.LastIndexOf("."c) OrElse s.IndexOf("."c) >= 0 AndAlso s.IndexOf("."c) < s.Length - 3 Then
+                e.Handled = True
             End If
         Else
             ' Any other character is dropped.

@@ -52,9 +52,9 @@ Public Class frmInsp_HiveCondition
     ''' </summary>
     Public Sub FillCombo()
         '... filling combo box with database records
+        Dim con As New OleDb.OleDbConnection
         Try
 
-            Dim con As New OleDb.OleDbConnection
             con = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             adp = New OleDb.OleDbDataAdapter
@@ -69,6 +69,8 @@ Public Class frmInsp_HiveCondition
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub frmApiary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -308,9 +308,13 @@ Public Class frmMain
             If con IsNot Nothing Then con.Close()
             ' The database must sit next to the executable under this exact name. Overwrite is
             ' True, so picking an existing file replaces it without a further prompt.
-            IO.File.Copy(Application.StartupPath + "\BKS_DB.accdb", FL.FileName, True)
-            ' If the copy throws, the exception leaves this handler and the connection is not
-            ' reopened.
+            Try
+                IO.File.Copy(Application.StartupPath + "\BKS_DB.accdb", FL.FileName, True)
+            Catch ex As Exception
+                ' A missing or locked database, or a target that can't be written, is reported
+                ' here and the connection is reopened all the same.
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
             If con IsNot Nothing Then con.Open()
 
         End If
@@ -326,7 +330,11 @@ Public Class frmMain
             If con IsNot Nothing Then con.Close()
             ' This replaces the live database with the chosen file, whatever its extension.
             ' Overwrite is True, and the current data is lost unless it was backed up first.
-            IO.File.Copy(FL.FileName, Application.StartupPath + "\BKS_DB.accdb", True)
+            Try
+                IO.File.Copy(FL.FileName, Application.StartupPath + "\BKS_DB.accdb", True)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
             ' The Load handler is called with no sender or event args, so anything added to it
             ' must not rely on them.
             frmMain_Load(Nothing, Nothing)
