@@ -103,6 +103,30 @@ Public Class EntryFormTests
     End Sub
 
     <Test>
+    Public Sub EntryFormsOnAnUnreadableDatabaseCloseTheirConnection()
+        UnreadableDatabase()
+        Dim a = MyProject.Forms.frmApiary
+        Answering(AddressOf a.Show)
+        a.txtApiaryID.Text = "A1"
+        a.txtApiaryName.Text = "Hill"
+        a.btnUpdate_record.Enabled = True
+        Assert.That(Click(a.btnUpdate_record), Has.Count.EqualTo(1))
+        Assert.That(ConnectionOf(a), [Is].EqualTo(ConnectionState.Closed))
+
+        Dim h = MyProject.Forms.frmHarvest
+        Answering(AddressOf h.Show)
+        h.cmbApiaryName.Items.Add("Hill")
+        Assert.That(Answering(Sub() h.cmbApiaryName.SelectedItem = "Hill"), Has.Count.EqualTo(1))
+        Assert.That(ConnectionOf(h), [Is].EqualTo(ConnectionState.Closed))
+
+        Dim c = MyProject.Forms.frmInsp_HiveCondition
+        Answering(AddressOf c.Show)
+        c.cmbHiveID.Text = "H1"
+        Assert.That(Click(c.btnSave), Has.Count.EqualTo(1))
+        Assert.That(ConnectionOf(c), [Is].EqualTo(ConnectionState.Closed))
+    End Sub
+
+    <Test>
     Public Sub BothInspectionsAreSavedForAHive()
         AddApiary("A1", "Hill")
         Db("insert into Hive(ID, ApiaryID) VALUES ('H1', 'A1')")

@@ -33,12 +33,17 @@ Public Class RecordListTests
     End Sub
 
     <Test>
-    Public Sub SearchOnAnUnreadableDatabaseClosesItsConnection()
+    Public Sub ListsOnAnUnreadableDatabaseCloseTheirConnection()
         UnreadableDatabase()
         For Each f As Form In New Form() {MyProject.Forms.frmApiaryRecord, MyProject.Forms.frmApiaryRecord1, MyProject.Forms.frmBeekeeperRecord, MyProject.Forms.frmGeneralInspectionRecord, MyProject.Forms.frmHarvestRecord, MyProject.Forms.frmHarvestRecord1, MyProject.Forms.frmHiveConditionRecord, MyProject.Forms.frmHiveConditionRecord1, MyProject.Forms.frmHiveRecord, MyProject.Forms.frmHiveRecord1}
-            Answering(AddressOf f.Show)
+            Assert.That(Answering(AddressOf f.Show), Has.Count.EqualTo(1), f.Name)
+            Assert.That(ConnectionOf(f), [Is].EqualTo(ConnectionState.Closed), f.Name)
             Dim search As Control = f.Controls.Find(If(TypeOf f Is frmBeekeeperRecord, "txtBeekeepers", "txtApiary"), True)(0)
             Assert.That(Answering(Sub() search.Text = "H"), Has.Count.EqualTo(1), f.Name)
+            Assert.That(ConnectionOf(f), [Is].EqualTo(ConnectionState.Closed), f.Name)
+            Dim dateSearch As Control() = f.Controls.Find("Button2", True)
+            If dateSearch.Length = 0 Then Continue For
+            Assert.That(Click(CType(dateSearch(0), Button)), Has.Count.EqualTo(1), f.Name)
             Assert.That(ConnectionOf(f), [Is].EqualTo(ConnectionState.Closed), f.Name)
         Next
     End Sub

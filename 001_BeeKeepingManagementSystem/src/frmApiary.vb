@@ -38,11 +38,10 @@ Public Class frmApiary
     End Sub
 
     Sub FillCombo()
-
+        ' This local con shadows the form's field, so calling FillCombo from the save or update
+        ' handlers leaves their open connection in the field untouched.
+        Dim con As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            ' This local con shadows the form's field, so calling FillCombo from the save or
-            ' update handlers leaves their open connection in the field untouched.
-            Dim con As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             adp = New OleDbDataAdapter()
 
@@ -62,6 +61,8 @@ Public Class frmApiary
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
 
     End Sub
@@ -219,9 +220,10 @@ Public Class frmApiary
             MessageBox.Show("Successfully updated", "Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
             btnUpdate_record.Enabled = False
             FillCombo()
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -13,6 +13,7 @@ Public Class frmApiaryRecord
             ' Clicking a row header selects that row, and MultiSelect is off, so this is the only
             ' selected row. If nothing is selected, the exception is caught and shown.
             row = dataGridView1.SelectedRows(0)
+            If row.IsNewRow Then Exit Sub
             Me.Hide()
             frmApiary.Show()
             ' Cell indexes follow the column order of the SELECT in GetData and
@@ -87,9 +88,10 @@ Public Class frmApiaryRecord
             Dim ds As New DataSet()
             da.Fill(ds, "Apiary")
             dataGridView1.DataSource = ds.Tables("Apiary").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click

@@ -51,9 +51,10 @@ Public Class frmApiaryRecord1
             Dim ds As DataSet = New DataSet
             adp.Fill(ds, "Apiary")
             dataGridView1.DataSource = ds.Tables("Apiary").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click

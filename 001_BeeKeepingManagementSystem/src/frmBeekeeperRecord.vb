@@ -18,6 +18,7 @@ Public Class frmBeekeeperRecord
         Try
             ' If no row is selected this throws, and the Catch shows the message.
             Dim rowBeekeeper = dataGridView1.SelectedRows(0)
+            If rowBeekeeper.IsNewRow Then Exit Sub
             Me.Hide()
             frmBeeKeeper.Show()
             ' Cells(0) to Cells(10) follow the column order of the SELECT in GetData and
@@ -90,10 +91,11 @@ Public Class frmBeekeeperRecord
 
             adp.Fill(ds, "Beekeeper")
             dataGridView1.DataSource = ds.Tables("Beekeeper").DefaultView
-            con.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -11,6 +11,7 @@ Public Class frmCustomerRecord
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim rowCustomer = dataGridView1.SelectedRows(0)
+            If rowCustomer.IsNewRow Then Exit Sub
             Me.Hide()
             frmcustomer.Show()
             ' Cells(0) to Cells(5) follow the column order of the SELECT in GetData and

@@ -16,6 +16,7 @@ Public Class frmCustomerRecord2
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim rowCustomer = dataGridView1.SelectedRows(0)
+            If rowCustomer.IsNewRow Then Exit Sub
             Me.Hide()
             frmSales.Show()
             frmSales.txtCustomerID.Text = rowCustomer.Cells(0).Value.ToString

@@ -13,11 +13,12 @@ Public Class frmGeneralInspectionRecord
             ' SelectedRows(0) throws when no row is selected. The Catch below turns that into a
             ' message box, and this form stays visible because Hide has not run yet.
             Dim dr As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If dr.IsNewRow Then Exit Sub
             Me.Hide()
             frmInsp_General.Show()
             ' Cell indexes follow the column order of the SELECT, so 8 is Strength % and 9 is Hive
-            ' State. Reordering the query columns means remapping these indexes. Clicking the
-            ' empty new-row header gives a Nothing value here and ends in the Catch.
+            ' State. Reordering the query columns means remapping these indexes. The empty new-row
+            ' line has no record and was passed over above.
             frmInsp_General.txtID.Text = dr.Cells(0).Value.ToString
             frmInsp_General.cmbHiveID.Text = dr.Cells(1).Value.ToString
             frmInsp_General.txtApiaryName.Text = dr.Cells(2).Value.ToString
@@ -105,9 +106,10 @@ Public Class frmGeneralInspectionRecord
             Dim ds As New DataSet
             adp.Fill(ds, "Inspection_General")
             dataGridView1.DataSource = ds.Tables("Inspection_General").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -177,9 +179,10 @@ Public Class frmGeneralInspectionRecord
             ' DataSet table lookup ignores case when only one name matches, so
             ' "Inspection_general" finds the table filled above.
             dataGridView1.DataSource = ds.Tables("Inspection_general").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

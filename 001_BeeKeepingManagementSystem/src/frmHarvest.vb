@@ -276,6 +276,11 @@ Public Class frmHarvest
                 ' the name, the first one returned is used.
                 txtApiaryID.Text = rdr.GetString(0)
             End If
+
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             If Not rdr Is Nothing Then
                 rdr.Close()
             End If
@@ -283,10 +288,6 @@ Public Class frmHarvest
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
-
-
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -21,6 +21,7 @@ Public Class frmHarvestRecord
             ' Clicking a row header selects that row. If no row is selected, this throws and the
             ' Catch shows the message.
             Dim row As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If row.IsNewRow Then Exit Sub
             Me.Hide()
             frmHarvest.Show()
             ' The cell indexes 0 to 8 follow the column order of the SELECT statements, so
@@ -98,10 +99,11 @@ Public Class frmHarvestRecord
             Dim ds As New DataSet()
             adp.Fill(ds, "Harvest")
             dataGridView1.DataSource = ds.Tables("Harvest").DefaultView
-            con.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -183,9 +185,10 @@ Public Class frmHarvestRecord
             Dim ds As New DataSet()
             adp.Fill(ds, "Harvest")
             dataGridView1.DataSource = ds.Tables("Harvest").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -58,9 +58,10 @@ Public Class frmHarvestRecord1
             Dim ds As New DataSet
             da.Fill(ds, "Harvest")
             dataGridView1.DataSource = ds.Tables("Harvest").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -134,9 +135,10 @@ Public Class frmHarvestRecord1
             da.Fill(ds, "Harvest")
 
             dataGridView1.DataSource = ds.Tables("Harvest").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -22,6 +22,7 @@ Public Class frmHiveConditionRecord
         Try
             'DataGridViewRowの取得
             Dim dgvrow As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If dgvrow.IsNewRow Then Exit Sub
             Me.Hide()
             frmInsp_HiveCondition.Show()
 
@@ -135,9 +136,10 @@ Public Class frmHiveConditionRecord
             Dim ds As New DataSet()
             adp.Fill(ds, "Inspection_Hive_Condition")
             Me.dataGridView1.DataSource = ds.Tables("Inspection_Hive_Condition").DefaultView
-            con.Close()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     
@@ -212,9 +214,10 @@ Public Class frmHiveConditionRecord
             Dim ds As New DataSet()
             adp.Fill(ds, "Inspection_Hive_Condition")
             Me.dataGridView1.DataSource = ds.Tables("Inspection_Hive_Condition").DefaultView
-            con.Close()
         Catch ex As System.Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

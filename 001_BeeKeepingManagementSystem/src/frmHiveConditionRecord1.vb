@@ -58,9 +58,10 @@ Public Class frmHiveConditionRecord1
             Dim ds As New DataSet()
             adp.Fill(ds, "Inspection_Hive_Condition")
             dataGridView1.DataSource = ds.Tables("Inspection_Hive_Condition").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -132,9 +133,10 @@ Public Class frmHiveConditionRecord1
             Dim ds As New DataSet()
             adp.Fill(ds, "Inspection_Hive_Condition")
             dataGridView1.DataSource = ds.Tables("Inspection_Hive_Condition").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

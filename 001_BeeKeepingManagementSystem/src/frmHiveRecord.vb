@@ -13,6 +13,7 @@ Public Class frmHiveRecord
             ' MultiSelect is off, so only one row can be selected. If no row is selected, this
             ' throws and the catch shows the message.
             Dim drv As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If drv.IsNewRow Then Exit Sub
             Me.Hide()
             Call frmHive.Show()
 
@@ -86,9 +87,10 @@ Public Class frmHiveRecord
             Dim ds As New DataSet
             adp.Fill(ds, "Hive")
             dataGridView1.DataSource = ds.Tables("Hive").DefaultView
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     'Button3 = Export to Excel

@@ -61,12 +61,13 @@ Public Class frmHiveRecord1
             Dim ds As DataSet = New DataSet
             ad.Fill(ds, "Hive")
             dataGridView1.DataSource = ds.Tables("Hive").DefaultView
-            con.Close()
 
         Catch ex As Exception
 
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            con.Close()
         End Try
 
     End Sub

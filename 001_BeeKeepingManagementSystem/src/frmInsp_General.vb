@@ -44,8 +44,8 @@ Public Class frmInsp_General
     ''' refilled.
     ''' </summary>
     Public Sub FillCombo()
+        Dim con As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            Dim con As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             adp = New OleDbDataAdapter
             adp.SelectCommand = New OleDbCommand("SELECT distinct (ID) FROM hive", con)
@@ -60,6 +60,8 @@ Public Class frmInsp_General
             Next
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 

@@ -144,9 +144,11 @@ Public Class frmInsp_HiveCondition
             ' Save stays disabled after a successful insert, so the same entry cannot be inserted
             ' twice. New Record turns it back on.
             btnSave.Enabled = False
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Nothing when the hive ID check stops the first save.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 

@@ -11,6 +11,7 @@ Public Class frmLoginDetails
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim rowUser = dataGridView1.SelectedRows(0)
+            If rowUser.IsNewRow Then Exit Sub
             Me.Hide()
             frmRegistration.Show()
             ' Cells(0) to Cells(6) follow the column order of the SELECT in GetData and

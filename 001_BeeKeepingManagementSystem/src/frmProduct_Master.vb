@@ -103,6 +103,7 @@ Public Class frmProduct_Master
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim row As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If row.IsNewRow Then Exit Sub
             txtProductName.Text = row.Cells(0).Value.ToString()
             btnDelete.Enabled = True
             btnSave.Enabled = False

@@ -17,6 +17,7 @@ Public Class frmSalesRecord
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim rowSale = dataGridView1.SelectedRows(0)
+            If rowSale.IsNewRow Then Exit Sub
             Me.Hide()
             frmSales.Show()
             ' Cells(n) follow the column order of the SELECT in GetData and txtCustomers_TextChanged.

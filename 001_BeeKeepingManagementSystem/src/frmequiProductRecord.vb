@@ -13,6 +13,7 @@ Public Class frmequiProductRecord
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim row As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If row.IsNewRow Then Exit Sub
             Me.Hide()
             frmEquipmentPricing.Show()
             ' The cell indexes follow the column order of the SELECT statements.

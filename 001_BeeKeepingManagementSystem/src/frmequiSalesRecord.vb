@@ -19,6 +19,7 @@ Public Class frmequiSalesRecord
     Private Sub dataGridView1_RowHeaderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dataGridView1.RowHeaderMouseClick
         Try
             Dim row As DataGridViewRow = dataGridView1.SelectedRows(0)
+            If row.IsNewRow Then Exit Sub
             Me.Hide()
             frmEquiSales.Show()
             frmEquiSales.txtBillNo.Text = row.Cells(0).Value.ToString
