@@ -95,11 +95,31 @@ Public Class EntryFormTests
     End Sub
 
     <Test>
-    Public Sub StrengthTakesOnePointAndTwoDecimals()
+    Public Sub StrengthAndMoistureTakeOnePointAndTwoDecimals()
         Dim g = MyProject.Forms.frmInsp_General
         g.Show()
-        Dim box As TextBox = g.txtStrengthPer
-        Assert.That({Takes(box, "45", "6"c), Takes(box, "45.1", "2"c), Takes(box, "45.12", "3"c), Takes(box, "45.", "."c)}, [Is].EqualTo({True, True, False, False}))
+        Dim h = MyProject.Forms.frmHarvest
+        h.Show()
+        For Each box As TextBox In {g.txtStrengthPer, h.txtMoisturePer}
+            Assert.That({Takes(box, "45", "6"c), Takes(box, "45.1", "2"c), Takes(box, "45.12", "3"c), Takes(box, "45.", "."c)}, [Is].EqualTo({True, True, False, False}), box.Name)
+        Next
+    End Sub
+
+    ''' <summary>Each write fails on the unreadable database, is reported, and leaves the form's
+    ''' connection closed.</summary>
+    Private Sub WritesFailAndClose(ByVal form As Form, ByVal ParamArray buttons() As Button)
+        For Each b As Button In buttons
+            b.Enabled = True
+            Assert.That(Click(b, If(b.Name = "btnDelete", "Yes", "OK")).Last(), [Does].StartWith("Error: "), form.Name & "." & b.Name)
+            Assert.That(ConnectionOf(form), [Is].EqualTo(ConnectionState.Closed), form.Name & "." & b.Name)
+        Next
+    End Sub
+
+    ''' <summary>Picks an item of the list, whose lookup fails on the unreadable database.</summary>
+    Private Sub LookupFailsAndCloses(ByVal form As Form, ByVal list As ComboBox, ByVal item As String)
+        list.Items.Add(item)
+        Assert.That(Answering(Sub() list.SelectedItem = item), Has.Count.EqualTo(1), form.Name)
+        Assert.That(ConnectionOf(form), [Is].EqualTo(ConnectionState.Closed), form.Name)
     End Sub
 
     <Test>
@@ -109,21 +129,43 @@ Public Class EntryFormTests
         Answering(AddressOf a.Show)
         a.txtApiaryID.Text = "A1"
         a.txtApiaryName.Text = "Hill"
-        a.btnUpdate_record.Enabled = True
-        Assert.That(Click(a.btnUpdate_record), Has.Count.EqualTo(1))
-        Assert.That(ConnectionOf(a), [Is].EqualTo(ConnectionState.Closed))
+        WritesFailAndClose(a, a.btnSave, a.btnUpdate_record, a.btnDelete)
+
+        Dim b = MyProject.Forms.frmBeeKeeper
+        Answering(AddressOf b.Show)
+        b.txtBeekeeperName.Text = "Reza"
+        WritesFailAndClose(b, b.btnSave, b.btnUpdate_record, b.btnDelete)
 
         Dim h = MyProject.Forms.frmHarvest
         Answering(AddressOf h.Show)
-        h.cmbApiaryName.Items.Add("Hill")
-        Assert.That(Answering(Sub() h.cmbApiaryName.SelectedItem = "Hill"), Has.Count.EqualTo(1))
-        Assert.That(ConnectionOf(h), [Is].EqualTo(ConnectionState.Closed))
+        LookupFailsAndCloses(h, h.cmbApiaryName, "Hill")
+        h.txtApiaryID.Text = "A1"
+        h.cmbProduct.Text = "Honey"
+        h.txtQty.Text = "250"
+        h.txtMoisturePer.Text = "18"
+        WritesFailAndClose(h, h.btnSave, h.btnUpdate_record, h.btnDelete)
+
+        Dim g = MyProject.Forms.frmInsp_General
+        Answering(AddressOf g.Show)
+        LookupFailsAndCloses(g, g.cmbHiveID, "H1")
+        g.txtStrengthPer.Text = "80"
+        WritesFailAndClose(g, g.btnSave, g.btnUpdate_record, g.btnDelete)
 
         Dim c = MyProject.Forms.frmInsp_HiveCondition
         Answering(AddressOf c.Show)
-        c.cmbHiveID.Text = "H1"
-        Assert.That(Click(c.btnSave), Has.Count.EqualTo(1))
-        Assert.That(ConnectionOf(c), [Is].EqualTo(ConnectionState.Closed))
+        LookupFailsAndCloses(c, c.cmbHiveID, "H1")
+        WritesFailAndClose(c, c.btnSave, c.btnUpdate_record, c.btnDelete)
+    End Sub
+
+    <Test>
+    Public Sub BeekeeperIsGivenAnIdNoOtherHas()
+        ' Every ID is taken but those that start B-99.
+        Db("WITH RECURSIVE d(x) AS (SELECT 1 UNION ALL SELECT x + 1 FROM d WHERE x < 9) INSERT INTO Beekeeper(ID) SELECT 'B-' || a.x || b.x || c.x || e.x || f.x || g.x FROM d a, d b, d c, d e, d f, d g WHERE a.x < 9 OR b.x < 9")
+        Dim f = MyProject.Forms.frmBeeKeeper
+        f.Show()
+        f.txtBeekeeperName.Text = "Reza"
+        Assert.That(Click(f.btnSave), [Is].EqualTo({"Record: Successfully saved"}))
+        StringAssert.StartsWith("B-99", f.txtBeekeeperID.Text)
     End Sub
 
     <Test>

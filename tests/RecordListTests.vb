@@ -49,6 +49,21 @@ Public Class RecordListTests
     End Sub
 
     <Test>
+    Public Sub FromLaterThanToKeepsFocusOnTheToDate()
+        For Each f As Form In New Form() {MyProject.Forms.frmGeneralInspectionRecord, MyProject.Forms.frmHarvestRecord, MyProject.Forms.frmHarvestRecord1, MyProject.Forms.frmHiveConditionRecord, MyProject.Forms.frmHiveConditionRecord1}
+            f.Show()
+            Dim name As String = If(f.Name.StartsWith("frmHarvest"), "dtpHarvestDate", "dtpInspDate")
+            CType(f.Controls.Find(name & "From", True)(0), DateTimePicker).Value = New Date(2026, 3, 20)
+            Dim until As DateTimePicker = CType(f.Controls.Find(name & "To", True)(0), DateTimePicker)
+            until.Value = New Date(2026, 3, 15)
+            Dim e As New ComponentModel.CancelEventArgs
+            Dim validating As Reflection.MethodInfo = GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.That(Answering(Sub() validating.Invoke(until, {e})), [Is].EqualTo({"Input Error: Invalid Selection"}), f.Name)
+            Assert.That(e.Cancel, f.Name)
+        Next
+    End Sub
+
+    <Test>
     Public Sub ExportWritesTheGridToCsv()
         Dim f = MyProject.Forms.frmApiaryRecord
         f.Show()

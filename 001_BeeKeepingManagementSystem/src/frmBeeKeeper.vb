@@ -150,6 +150,18 @@ Public Class frmBeeKeeper
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
 
+            ' A new number is drawn while another beekeeper already has this one.
+            cmd = New OleDbCommand("select ID from Beekeeper where ID=?", con)
+            cmd.Parameters.AddWithValue("@ID", txtBeekeeperID.Text)
+            rdr = cmd.ExecuteReader()
+            While rdr.Read()
+                rdr.Close()
+                txtBeekeeperID.Text = "B-" + GetUniqueKey(6)
+                cmd.Parameters(0).Value = txtBeekeeperID.Text
+                rdr = cmd.ExecuteReader()
+            End While
+            rdr.Close()
+
             ' create a sql command to insert record
             sql_Insert = "insert into Beekeeper( ID, Beekeeper_name, [Position], Gender, ModernBeehive, TraditionalBeehive, NameOfGroup, District, Portion, Region, Country) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
 
@@ -178,12 +190,13 @@ Public Class frmBeeKeeper
             Autocomplete()
             FillCombo()
             FillCombo1()
-            ' This connection is closed only after the refills. Each refill opens a connection of
-            ' its own.
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            ' This connection is closed only after the refills. Each refill opens a connection of
+            ' its own. It is Nothing when the name check stops the first save.
+            If con IsNot Nothing Then con.Close()
         End Try
 
     End Sub
@@ -226,10 +239,10 @@ Public Class frmBeeKeeper
                 Reset()
             End If
 
-            con.Close()
-
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub btnUpdate_record_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate_record.Click
@@ -266,11 +279,12 @@ Public Class frmBeeKeeper
             Autocomplete()
             FillCombo()
             FillCombo1()
-            con.Close()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+            con.Close()
         End Try
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click

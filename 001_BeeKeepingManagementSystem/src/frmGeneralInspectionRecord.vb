@@ -195,10 +195,10 @@ Public Class frmGeneralInspectionRecord
     End Sub
 
     Private Sub dtpInspDateTo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpInspDateTo.Validating
-        ' This only warns. e.Cancel is not set, so focus can still leave and the search can run
-        ' with From later than To.
+        ' e.Cancel keeps focus here, so no search runs with From later than To.
         If (dtpInspDateFrom.Value.Date > dtpInspDateTo.Value.Date) Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
             dtpInspDateTo.Focus()
         End If
     End Sub

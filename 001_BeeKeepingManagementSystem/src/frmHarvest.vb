@@ -38,8 +38,8 @@ Public Class frmHarvest
     ''' this again does not duplicate entries.
     ''' </summary>
     Public Sub FillCombo()
+        Dim conx As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            Dim conx As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             conx.Open()
 
             adp = New OleDbDataAdapter
@@ -58,14 +58,16 @@ Public Class frmHarvest
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            conx.Close()
         End Try
     End Sub
     ''' <summary>
     ''' Fills the product list the same way from Product.ProductName.
     ''' </summary>
     Public Sub FillCombo1()
+        Dim conx As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
         Try
-            Dim conx As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             conx.Open()
 
             adp = New OleDbDataAdapter
@@ -84,6 +86,8 @@ Public Class frmHarvest
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            conx.Close()
         End Try
     End Sub
     ''' <summary>
@@ -126,7 +130,7 @@ Public Class frmHarvest
             End If
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
-
+            con.Close()
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             ' OleDb ignores the parameter names and binds values to the ? marks by position, so
@@ -153,9 +157,11 @@ Public Class frmHarvest
             ' Save stays disabled after a successful insert until Reset runs, so pressing Save or
             ' Enter again does not add the same harvest twice.
             btnSave.Enabled = False
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Nothing when a check stops the first save.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -188,9 +194,10 @@ Public Class frmHarvest
                 MessageBox.Show("No record found", "Sorry", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Reset()
             End If
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -238,9 +245,11 @@ Public Class frmHarvest
             MessageBox.Show("Successfully updated", "Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
             btnUpdate_record.Enabled = False
 
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Nothing when a check stops the first update.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -308,9 +317,9 @@ Public Class frmHarvest
             If Integer.TryParse(txt, tmpInt) AndAlso txt.Length > 16 Then
                 e.Handled = True
             Else
-                Dim tmp As Double = 0
-                If Double.TryParse(txt, tmp) AndAlso (txt.IndexOf("."c) < txt.Length - 3) Then
-                    e.Handled = False
+                ' A second "." or a third decimal digit is dropped.
+                If txt.IndexOf("."c) <> txt.LastIndexOf("."c) OrElse (txt.IndexOf("."c) >= 0 AndAlso txt.IndexOf("."c) < txt.Length - 3) Then
+                    e.Handled = True
                 End If
             End If
         Else

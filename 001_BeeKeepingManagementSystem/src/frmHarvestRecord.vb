@@ -200,9 +200,10 @@ Public Class frmHarvestRecord
     End Sub
 
     Private Sub dtpInspDateTo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpHarvestDateTo.Validating
-        ' This check only warns and refocuses the picker. e.Cancel is not set.
+        ' This check warns, and e.Cancel keeps focus on the picker.
         If dtpHarvestDateFrom.Value.Date > dtpHarvestDateTo.Value.Date Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
             dtpHarvestDateTo.Focus()
         End If
     End Sub

@@ -161,6 +161,7 @@ Public Class frmHarvestRecord1
         i = Date.Compare(StartDate, EndDate)
         If i > 0 Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
             dtpHarvestDateTo.Focus()
         End If
     End Sub

@@ -229,10 +229,11 @@ Public Class frmHiveConditionRecord
     End Sub
 
     Private Sub dtpInspDateTo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpInspDateTo.Validating
-        ' This warns but never sets e.Cancel, so focus still leaves and the reversed range can
-        ' still be searched.
+        ' This warns and sets e.Cancel, so focus stays here and the reversed range is not
+        ' searched.
         If DateTime.Compare(dtpInspDateFrom.Value.Date, dtpInspDateTo.Value.Date) > 0 Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
             dtpInspDateTo.Focus()
         End If
     End Sub

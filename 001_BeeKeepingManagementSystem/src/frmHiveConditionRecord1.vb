@@ -152,9 +152,10 @@ Public Class frmHiveConditionRecord1
     End Sub
 
     Private Sub dtpInspDateTo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpInspDateTo.Validating
-        ' e.Cancel is not set, so the message is shown but focus can still leave the picker.
+        ' The message is shown and e.Cancel keeps focus on the picker.
         If Me.dtpInspDateFrom.Value.Date > dtpInspDateTo.Value.Date Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            e.Cancel = True
             dtpInspDateTo.Focus()
         End If
     End Sub

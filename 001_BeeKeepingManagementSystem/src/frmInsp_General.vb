@@ -137,9 +137,11 @@ Public Class frmInsp_General
             ' Turned off after a successful insert so pressing Save again, or Enter as the form's
             ' accept button, does not add the same inspection twice; Reset turns it back on.
             btnSave.Enabled = False
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Nothing when a check stops the first save.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -172,9 +174,10 @@ Public Class frmInsp_General
                 MessageBox.Show("No record found", "Sorry", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Reset()
             End If
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -233,9 +236,11 @@ Public Class frmInsp_General
             cmd.ExecuteReader()
             MessageBox.Show("Successfully updated", "Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
             btnUpdate_record.Enabled = False
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Nothing when a check stops the first update.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -290,6 +295,9 @@ Public Class frmInsp_General
                 ' below.
                 txtApiaryName.Text = rdr.GetString(0)
             End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             If Not rdr Is Nothing Then
                 rdr.Close()
             End If
@@ -297,8 +305,6 @@ Public Class frmInsp_General
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -182,9 +182,10 @@ Public Class frmInsp_HiveCondition
                 MessageBox.Show("No record found", "Sorry", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call Reset()
             End If
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            con.Close()
         End Try
     End Sub
 
@@ -247,9 +248,11 @@ Public Class frmInsp_HiveCondition
             cmd.ExecuteReader()
             MessageBox.Show("Successfully updated", "Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
             btnUpdate_record.Enabled = False
-            con.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' Nothing when the hive ID check stops the first update.
+            If con IsNot Nothing Then con.Close()
         End Try
     End Sub
 
@@ -278,15 +281,15 @@ Public Class frmInsp_HiveCondition
                 txtApiaryName.Text = rdr.GetString(0)
 
             End If
-
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             If Not rdr Is Nothing Then
                 rdr.Close()
             End If
             If con.State = ConnectionState.Open Then
                 con.Close()
             End If
-        Catch ex As Exception
-            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
