@@ -94,6 +94,15 @@ Public Class EntryFormTests
         Assert.That(Db("select * from Harvest").Rows.Count, [Is].EqualTo(0))
     End Sub
 
+    ''' <summary>A key typed at the end of the box's text; True when the box takes it.</summary>
+    Private Function Takes(ByVal box As TextBox, ByVal text As String, ByVal key As Char) As Boolean
+        box.Text = text
+        box.SelectionStart = text.Length
+        Dim e As New KeyPressEventArgs(key)
+        Raise(box, "OnKeyPress", e)
+        Return Not e.Handled
+    End Function
+
     <Test>
     Public Sub StrengthAndMoistureTakeOnePointAndTwoDecimals()
         Dim g = MyProject.Forms.frmInsp_General

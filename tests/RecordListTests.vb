@@ -57,8 +57,7 @@ Public Class RecordListTests
             Dim until As DateTimePicker = CType(f.Controls.Find(name & "To", True)(0), DateTimePicker)
             until.Value = New Date(2026, 3, 15)
             Dim e As New ComponentModel.CancelEventArgs
-            Dim validating As Reflection.MethodInfo = GetType(Control).GetMethod("OnValidating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Assert.That(Answering(Sub() validating.Invoke(until, {e})), [Is].EqualTo({"Input Error: Invalid Selection"}), f.Name)
+            Assert.That(Answering(Sub() Raise(until, "OnValidating", e)), [Is].EqualTo({"Input Error: Invalid Selection"}), f.Name)
             Assert.That(e.Cancel, f.Name)
         Next
     End Sub

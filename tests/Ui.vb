@@ -87,14 +87,10 @@ Public MustInherit Class UiTest
         File.WriteAllText(Path.Combine(DataDir, "BKS_DB.accdb"), "not a database")
     End Sub
 
-    ''' <summary>A key typed at the end of the box's text; True when the box takes it.</summary>
-    Protected Function Takes(ByVal box As TextBox, ByVal text As String, ByVal key As Char) As Boolean
-        box.Text = text
-        box.SelectionStart = text.Length
-        Dim e As New KeyPressEventArgs(key)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
-        Return Not e.Handled
-    End Function
+    ''' <summary>Raises the control's event through its protected On method, as a user's input does.</summary>
+    Protected Sub Raise(ByVal control As Control, ByVal onMethod As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+    End Sub
 
     ''' <summary>A form's grid.</summary>
     Protected Function Grid(ByVal form As Form, Optional ByVal name As String = "dataGridView1") As DataGridView
