@@ -228,7 +228,7 @@ Public Class frmApiary
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
+    Private Sub btnGetData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
         ' The form is cleared before the record list opens.
         Reset()
         ' frmApiaryRecord is the form's default instance, so the same window is reused on each

@@ -107,7 +107,7 @@ Public Class frmApiaryRecord1
     ''' <summary>
     ''' Fills the grid with all apiaries before anything is typed in the search box.
     ''' </summary>
-    Private Sub frmApiaryRecord_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub frmApiaryRecord1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         GetData()
     End Sub
 End Class

@@ -287,7 +287,7 @@ Public Class frmBeeKeeper
             con.Close()
         End Try
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
+    Private Sub btnGetData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
         ' The form is cleared before the record list is shown, so no stale ID is left for Delete
         ' or Update.
         Reset()

@@ -63,17 +63,17 @@ Public Class frmGeneralInspectionRecord
         ' Row numbers are shown 1-based.
         Dim rowIdx As String = (e.RowIndex + 1).ToString()
 
-        Dim gfx As SizeF = e.Graphics.MeasureString(rowIdx, Me.Font)
+        Dim size As SizeF = e.Graphics.MeasureString(rowIdx, Me.Font)
         ' The header only ever widens, to the text width plus 20, and never shrinks back.
-        If dataGridView1.RowHeadersWidth < Convert.ToInt32((gfx.Width + 20)) Then
-            dataGridView1.RowHeadersWidth = Convert.ToInt32((gfx.Width + 20))
+        If dataGridView1.RowHeadersWidth < Convert.ToInt32((size.Width + 20)) Then
+            dataGridView1.RowHeadersWidth = Convert.ToInt32((size.Width + 20))
         End If
 
         Dim b As Brush = SystemBrushes.ControlText
 
         ' This centres the number vertically. A 22-pixel row with 14-pixel text is drawn 4 pixels
         ' down.
-        e.Graphics.DrawString(rowIdx, Me.Font, b, e.RowBounds.Location.X + 15, e.RowBounds.Location.Y + ((e.RowBounds.Height - gfx.Height) / 2.0F))
+        e.Graphics.DrawString(rowIdx, Me.Font, b, e.RowBounds.Location.X + 15, e.RowBounds.Location.Y + ((e.RowBounds.Height - size.Height) / 2.0F))
 
     End Sub
 
@@ -160,7 +160,7 @@ Public Class frmGeneralInspectionRecord
         End Try
     End Sub
 
-    Private Sub frmHiveRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGeneralInspectionRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetData()
     End Sub
 

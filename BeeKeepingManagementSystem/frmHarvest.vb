@@ -93,7 +93,7 @@ Public Class frmHarvest
     ''' <summary>
     ''' Both lists are filled here, before the user can pick from them.
     ''' </summary>
-    Private Sub frmApiary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHarvest_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo()
         FillCombo1()
     End Sub
@@ -253,7 +253,7 @@ Public Class frmHarvest
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
+    Private Sub btnGetData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
         ' Reset runs first, so the entry fields are empty and only Save is enabled while the
         ' record list is open.
         Reset()
@@ -261,7 +261,7 @@ Public Class frmHarvest
         frmHarvestRecord.Show()
     End Sub
 
-    Private Sub txtStrength_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQty.KeyPress
+    Private Sub txtQty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQty.KeyPress
         ' Only '0' to '9' (codes 48 to 57) and backspace (code 8) get through, so no sign or
         ' decimal point can be typed.
         If ((e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And e.KeyChar <> Chr(8)) Then

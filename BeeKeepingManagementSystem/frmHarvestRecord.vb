@@ -166,7 +166,7 @@ Public Class frmHarvestRecord
 
     End Sub
 
-    Private Sub frmHiveRecord_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmHarvestRecord_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Call GetData()
     End Sub
 
@@ -199,7 +199,7 @@ Public Class frmHarvestRecord
         Call GetData()
     End Sub
 
-    Private Sub dtpInspDateTo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpHarvestDateTo.Validating
+    Private Sub dtpHarvestDateTo_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles dtpHarvestDateTo.Validating
         ' This check warns, and e.Cancel keeps focus on the picker.
         If dtpHarvestDateFrom.Value.Date > dtpHarvestDateTo.Value.Date Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

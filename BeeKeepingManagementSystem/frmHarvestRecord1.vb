@@ -10,17 +10,17 @@ Public Class frmHarvestRecord1
 
     Private Sub dataGridView1_RowPostPaint(sender As System.Object, e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles dataGridView1.RowPostPaint
         Dim rowIdx As String = (e.RowIndex + 1).ToString()
-        Dim strFormat As SizeF = e.Graphics.MeasureString(rowIdx, Font)
+        Dim size As SizeF = e.Graphics.MeasureString(rowIdx, Font)
 
         ' The row header only ever grows, to the text width plus 20 px, so it fits the widest
         ' number drawn so far.
-        If (dataGridView1.RowHeadersWidth < Convert.ToInt32((strFormat.Width + 20))) Then
-            dataGridView1.RowHeadersWidth = Convert.ToInt32((strFormat.Width + 20))
+        If (dataGridView1.RowHeadersWidth < Convert.ToInt32((size.Width + 20))) Then
+            dataGridView1.RowHeadersWidth = Convert.ToInt32((size.Width + 20))
         End If
         Dim br As Brush = SystemBrushes.ControlText
         ' Centres the number vertically. In a 22 px row with 14 px text, it is drawn 4 px below
         ' the row top.
-        e.Graphics.DrawString(rowIdx, Font, br, e.RowBounds.Location.X + 15, e.RowBounds.Location.Y + ((e.RowBounds.Height - strFormat.Height) / 2))
+        e.Graphics.DrawString(rowIdx, Font, br, e.RowBounds.Location.X + 15, e.RowBounds.Location.Y + ((e.RowBounds.Height - size.Height) / 2))
     End Sub
     Private Sub txtApiarys_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtApiary.TextChanged
         Try
@@ -116,7 +116,7 @@ Public Class frmHarvestRecord1
         End Try
 
     End Sub
-    Private Sub frmHiveRecord_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHarvestRecord1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         GetData()
     End Sub
 
@@ -153,7 +153,7 @@ Public Class frmHarvestRecord1
         GetData()
     End Sub
 
-    Private Sub dtpInspDateTo_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles dtpHarvestDateTo.Validating
+    Private Sub dtpHarvestDateTo_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles dtpHarvestDateTo.Validating
         Dim StartDate As Date = dtpHarvestDateFrom.Value.Date
         Dim EndDate As Date = dtpHarvestDateTo.Value.Date
         Dim i As Integer

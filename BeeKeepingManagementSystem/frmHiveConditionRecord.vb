@@ -196,7 +196,7 @@ Public Class frmHiveConditionRecord
         End Try
     End Sub
 
-    Private Sub frmHiveRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHiveConditionRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetData()
     End Sub
 

@@ -67,7 +67,7 @@ Public Class frmHiveConditionRecord1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Cursor.Current = Cursors.WaitCursor
-        Dim obj As Excel.Application
+        Dim excelApp As Excel.Application
         Dim book As Excel.Workbook
         Dim sheet As Excel.Worksheet
         ' Int16 holds at most 32767, so a larger row count throws on the assignment below, and the
@@ -75,11 +75,11 @@ Public Class frmHiveConditionRecord1
         Dim x, y, totColumns, totRows As Int16
         ' This runs before the Try, so if Excel cannot be created, the error reaches the caller
         ' instead of the message box, and the cursor is not reset.
-        obj = New Excel.Application
+        excelApp = New Excel.Application
         Try
-            book = obj.Workbooks.Add
+            book = excelApp.Workbooks.Add
             sheet = book.Worksheets(1)
-            obj.Visible = True
+            excelApp.Visible = True
             ' RowCount includes the trailing new-row placeholder, so totRows equals the data row
             ' count. For example, 5 data rows give RowCount 6 and totRows 5, and y runs 0 to 4.
             totRows = dataGridView1.RowCount - 1
@@ -110,11 +110,11 @@ Public Class frmHiveConditionRecord1
         Finally
             Cursor.Current = Cursors.Default
             ' This only drops the reference. Excel stays open and visible with the exported sheet.
-            obj = Nothing
+            excelApp = Nothing
         End Try
     End Sub
 
-    Private Sub frmHiveRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHiveConditionRecord1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetData()
     End Sub
 

@@ -121,7 +121,7 @@ Public Class frmHiveRecord1
             objApp = Nothing
         End Try
     End Sub
-    Private Sub frmHiveRecord_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmHiveRecord1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetData()
     End Sub
 

@@ -65,7 +65,7 @@ Public Class frmInsp_General
         End Try
     End Sub
 
-    Private Sub frmApiary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInsp_General_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillCombo()
     End Sub
 
@@ -116,8 +116,8 @@ Public Class frmInsp_General
 
             ' OleDb binds the ? markers by position, not by parameter name, so the Add calls below
             ' must follow this column order exactly.
-            Dim value As String = "insert into Inspection_general(Hive_ID, Insp_Date, chkQueen, chkEggs, chkUncapped_blood, chkCapped_Blood, StrengthPer, Hive_State, Temperature) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)"
-            cmd = New OleDbCommand(value)
+            Dim sql As String = "insert into Inspection_general(Hive_ID, Insp_Date, chkQueen, chkEggs, chkUncapped_blood, chkCapped_Blood, StrengthPer, Hive_State, Temperature) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)"
+            cmd = New OleDbCommand(sql)
             cmd.Connection = con
             cmd.Parameters.AddWithValue("@Hive_ID", cmbHiveID.Text)
             ' .Date drops the time of day, so only the calendar date is stored.
@@ -161,8 +161,8 @@ Public Class frmInsp_General
             Dim rowsAffected As Integer = 0
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
-            Dim value As String = "delete from Inspection_general where ID=?"
-            cmd = New OleDbCommand(value)
+            Dim sql As String = "delete from Inspection_general where ID=?"
+            cmd = New OleDbCommand(sql)
             cmd.Connection = con
             cmd.Parameters.AddWithValue("@ID", txtID.Text)
             rowsAffected = cmd.ExecuteNonQuery
@@ -220,8 +220,8 @@ Public Class frmInsp_General
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
             ' ID is the last marker here, so its parameter must be added last.
-            Dim value As String = "Update Inspection_general set Hive_ID=?, Insp_Date=?, chkQueen=?, chkEggs=?, chkUncapped_blood=?, chkCapped_Blood=?, StrengthPer=?, Hive_State=?, Temperature=? where ID=?"
-            cmd = New OleDbCommand(value)
+            Dim sql As String = "Update Inspection_general set Hive_ID=?, Insp_Date=?, chkQueen=?, chkEggs=?, chkUncapped_blood=?, chkCapped_Blood=?, StrengthPer=?, Hive_State=?, Temperature=? where ID=?"
+            cmd = New OleDbCommand(sql)
             cmd.Connection = con
             cmd.Parameters.AddWithValue("@Hive_ID", cmbHiveID.Text)
             cmd.Parameters.AddWithValue("@Insp_Date", dtpDate.Value.Date)
@@ -247,7 +247,7 @@ Public Class frmInsp_General
     ''' <summary>
     ''' Clears this form, then has the record form load its data before it is shown.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
+    Private Sub btnGetData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
         Reset()
         frmGeneralInspectionRecord.GetData()
         frmGeneralInspectionRecord.Show()

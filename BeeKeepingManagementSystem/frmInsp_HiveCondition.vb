@@ -73,7 +73,7 @@ Public Class frmInsp_HiveCondition
             con.Close()
         End Try
     End Sub
-    Private Sub frmApiary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmInsp_HiveCondition_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call FillCombo()
 
     End Sub
@@ -164,7 +164,7 @@ Public Class frmInsp_HiveCondition
     Public Sub DeleteRecord()
         Try
             Dim str As String
-            Dim row As Integer = 0
+            Dim rowsAffected As Integer = 0
             con = New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
 
@@ -172,10 +172,10 @@ Public Class frmInsp_HiveCondition
             cmd = New OleDb.OleDbCommand(str)
             cmd.Connection = con
             cmd.Parameters.AddWithValue("@ID", txtID.Text)
-            row = cmd.ExecuteNonQuery()
+            rowsAffected = cmd.ExecuteNonQuery()
             ' Zero affected rows means no row had the ID in txtID. The form is reset in both
             ' branches.
-            If row > 0 Then
+            If rowsAffected > 0 Then
                 MessageBox.Show("Successfully deleted", "Record", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Call Reset()
             Else
@@ -259,7 +259,7 @@ Public Class frmInsp_HiveCondition
     ''' <summary>
     ''' The form is cleared before the record list is loaded and shown.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
+    Private Sub btnGetData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetData.Click
         Call Reset()
         frmHiveConditionRecord.GetData()
         frmHiveConditionRecord.Show()
