@@ -12,8 +12,7 @@ Public Class frmApiaryRecord1
     Dim dt As New DataTable
     Private Sub dataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As DataGridViewRowPostPaintEventArgs) Handles dataGridView1.RowPostPaint
         Dim rowIdx As String = (e.RowIndex + 1).ToString()
-        Dim headerSize As New System.Drawing.SizeF
-        headerSize = e.Graphics.MeasureString(rowIdx, Me.Font)
+        Dim headerSize As SizeF = e.Graphics.MeasureString(rowIdx, Me.Font)
 
         ' The header only ever widens, so it settles at the widest number drawn so far. The extra
         ' 20 pixels leave room for the 15-pixel left offset used below.
@@ -22,7 +21,7 @@ Public Class frmApiaryRecord1
         End If
 
         Dim b As Brush = SystemBrushes.ControlText
-        e.Graphics.DrawString(rowIdx, Me.Font, b, CSng(e.RowBounds.Location.X + 15), CSng(e.RowBounds.Location.Y + ((e.RowBounds.Height - headerSize.Height) / 2.0F)))
+        e.Graphics.DrawString(rowIdx, Me.Font, b, e.RowBounds.Location.X + 15, e.RowBounds.Location.Y + ((e.RowBounds.Height - headerSize.Height) / 2.0F))
     End Sub
     Private Sub txtApiarys_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtApiary.TextChanged
         Try

@@ -156,10 +156,8 @@ Public Class frmHarvestRecord1
     Private Sub dtpHarvestDateTo_Validating(sender As System.Object, e As System.ComponentModel.CancelEventArgs) Handles dtpHarvestDateTo.Validating
         Dim StartDate As Date = dtpHarvestDateFrom.Value.Date
         Dim EndDate As Date = dtpHarvestDateTo.Value.Date
-        Dim i As Integer
         ' A result above zero means the From date is later than the To date.
-        i = Date.Compare(StartDate, EndDate)
-        If i > 0 Then
+        If Date.Compare(StartDate, EndDate) > 0 Then
             MessageBox.Show("Invalid Selection", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             e.Cancel = True
             dtpHarvestDateTo.Focus()

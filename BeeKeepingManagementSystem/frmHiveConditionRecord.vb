@@ -158,8 +158,8 @@ Public Class frmHiveConditionRecord
             ' default True, so with 5 records RowCount is 6, rowCount is 5 and j runs 0 to 4.
             ' Int16 caps this at 32767; a larger count throws OverflowException, which the Catch
             ' reports.
-            Dim rowCount As Int16 = CInt(dataGridView1.RowCount) - 1
-            Dim colCount As Int16 = CInt(dataGridView1.Columns.Count) - 1
+            Dim rowCount As Int16 = dataGridView1.RowCount - 1
+            Dim colCount As Int16 = dataGridView1.Columns.Count - 1
             Dim j, k, m As Int16
 
             With excelWorkSheet
