@@ -130,9 +130,6 @@ Public Class frmHarvest
             End If
             con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
             con.Open()
-            con.Close()
-            con = New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=|DataDirectory|\BKS_DB.accdb;Persist Security Info=False;")
-            con.Open()
             ' OleDb ignores the parameter names and binds values to the ? marks by position, so
             ' the AddWithValue calls below must stay in the column order of this statement.
             Dim strsql As String = "insert into Harvest(ApiaryID, Harvest_Date, ProductName, Quantity, Nectar_Source, MoisturePer, Comments) VALUES (?, ?, ?, ?, ?, ?, ?)"
