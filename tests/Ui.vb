@@ -73,8 +73,7 @@ Public MustInherit Class UiTest
         grid.ClearSelection()
         grid.Rows(index).Selected = True
         Dim e As New DataGridViewCellMouseEventArgs(-1, index, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-        Dim raise As MethodInfo = GetType(DataGridView).GetMethod("OnRowHeaderMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        Return Answering(Sub() raise.Invoke(grid, {e}), answers)
+        Return Answering(Sub() Raise(grid, "OnRowHeaderMouseClick", e), answers)
     End Function
 
     ''' <summary>The state of the connection that the form keeps in its field con.</summary>
@@ -89,7 +88,7 @@ Public MustInherit Class UiTest
 
     ''' <summary>Raises the control's event through its protected On method, as a user's input does.</summary>
     Protected Sub Raise(ByVal control As Control, ByVal onMethod As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
+        control.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {e})
     End Sub
 
     ''' <summary>A form's grid.</summary>
